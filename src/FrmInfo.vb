@@ -1,0 +1,4 @@
+' PLACEHOLDER
+Public Class FrmInfo
+    Inherits Form
+End Class

@@ -1,0 +1,5 @@
+' PLACEHOLDER
+Public Class FrmShoken
+    Inherits Form
+    Public tmpFrm As FrmReport
+End Class
