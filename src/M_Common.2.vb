@@ -306,6 +306,12 @@ Partial Module M_Common
             needTINFO = Nothing
             flSINFO_1 = Nothing
             flSINFO_2 = Nothing
+            flTRSINFO_1 = Nothing
+            flTRSINFO_2 = Nothing
+            STRds01 = Nothing
+            STRdt01 = Nothing
+            STRds02 = Nothing
+            STRdt02 = Nothing
             Sds01 = Nothing
             Sdt01 = Nothing
             Sds02 = Nothing
@@ -329,6 +335,14 @@ Partial Module M_Common
             Wdt_X2 = Nothing
             Wds_Y2 = Nothing
             Wdt_Y2 = Nothing
+            Wds_N1 = Nothing
+            Wdt_N1 = Nothing
+            Wds_N2 = Nothing
+            Wdt_N2 = Nothing
+            Cds_X1 = Nothing
+            Cds_X2 = Nothing
+            Cds_Y1 = Nothing
+            Cds_Y2 = Nothing
             Cdt_X1 = Nothing
             Cdt_X2 = Nothing
             Cdt_Y1 = Nothing

@@ -544,10 +544,10 @@ Partial Public Class FrmReport
         Else
             If tINFO.FlSonota Then
                 If tINFO.SonotaT = 1 Then
-                    Call SetPwDetail(lblKaPe2, Wdt_X2, "X1A", 1)
-                    Call SetPwDetail(lblKbPe2, Wdt_X2, "X1B", 1)
-                    Call SetPwDetail(lblHaPe2, Wdt_Y2, "Y1A", 1)
-                    Call SetPwDetail(lblHbPe2, Wdt_Y2, "Y1B", 1)
+                    Call SetPwDetail(lblKaPe2, Wdt_X2, "X2A", 1)
+                    Call SetPwDetail(lblKbPe2, Wdt_X2, "X2B", 1)
+                    Call SetPwDetail(lblHaPe2, Wdt_Y2, "Y2A", 1)
+                    Call SetPwDetail(lblHbPe2, Wdt_Y2, "Y2B", 1)
                 ElseIf tINFO.SonotaT = 2 Then
                     lblKaPe2.Text = Format(Val(lblKaQr2.Text) * tINFO.AwX2, "##0.00")
                     lblKbPe2.Text = Format(Val(lblKbQr2.Text) * tINFO.AwX2, "##0.00")
