@@ -69,13 +69,13 @@ Partial Module M_Common
     '#########################################################################################
     '機能      :INIファイルの読込処理を行う  共通・日付（名称）
     '返り値    :検索KEYに一致する値のリスト
-    'IN　　    :検索KEY
+    'IN　　    :検索KEY、INIファイル（省略時は名前リスト）
     'OUT       :日付
     '備考      :
     'Histroy   :2007/01/05 作成
     '　　　　　:
     '#########################################################################################
-    Public Function getIniName(ByVal keyW As String) As ArrayList
+    Public Function getIniName(ByVal keyW As String, Optional ByVal iniFile As String = "") As ArrayList
         Dim fp As System.IO.StreamReader = Nothing
         Dim buf As String
         Dim strW() As String
@@ -83,7 +83,7 @@ Partial Module M_Common
         Dim dList As New ArrayList()
 
         Try
-            fp = New System.IO.StreamReader(DRADETIX_NameFile, System.Text.Encoding.Default)
+            fp = New System.IO.StreamReader(If(iniFile = "", DRADETIX_NameFile, iniFile), System.Text.Encoding.Default)
 
             'Shift-JISで読み込む
 
