@@ -29,10 +29,9 @@ Partial Class FrmShoken
         '
         'Label1
         '
-        Me.Label1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label1.Location = New System.Drawing.Point(8, 8)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(560, 16)
+        Me.Label1.Size = New System.Drawing.Size(560, 20)
         Me.Label1.TabIndex = 5
         Me.Label1.Text = "定型文を選んで「追加」するか、所見を直接入力して下さい"
         '
