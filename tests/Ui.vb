@@ -62,6 +62,24 @@ Public Module Ui
         Return New Reply(Function(f) TypeOf f Is T, Sub(f) work(DirectCast(f, T)))
     End Function
 
+    ''' <summary>Types the path into the open/save file dialog and presses its Save/Open button.</summary>
+    Public Function ChooseFile(ByVal path As String) As Reply
+        Return New Reply(Function(f) f.GetType().Name = "DialogForm",
+                         Sub(f)
+                             Dim all = Descendants(f)
+                             all.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
+                             all.OfType(Of Button).First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+                         End Sub)
+    End Function
+
+    Private Function Descendants(ByVal c As Control) As List(Of Control)
+        Dim all As New List(Of Control) From {c}
+        For Each k As Control In c.Controls
+            all.AddRange(Descendants(k))
+        Next
+        Return all
+    End Function
+
     Public Class Reply
         Public ReadOnly Fits As Func(Of Form, Boolean)
         Public ReadOnly Work As Action(Of Form)
