@@ -199,7 +199,7 @@ Partial Module M_Common
             Dim f2x3 As Double
             Dim f2y3 As Double
             '2階傾斜部
-            If flSINFO_2 IsNot Nothing Then      '2012/12/19
+            If flTRSINFO_2 IsNot Nothing Then      '2012/12/19
                 For i As Integer = 0 To flTRSINFO_2.Length - 1
                     ' Same triangle and dimension layout as the lower-floor sloped parts, offset
                     ' from ori_x/ori_y.
