@@ -448,6 +448,7 @@ Namespace Microsoft.Office.Interop.Excel
                         cell.SetCellValue(CBool(v))
                     ElseIf TypeOf v Is Date Then
                         cell.SetCellValue(CDate(v))
+                        CellUtil.SetCellStyleProperty(cell, CellUtil.DATA_FORMAT, ws.Book.Book.CreateDataFormat().GetFormat("yyyy/m/d"))
                     ElseIf TypeOf v Is String Then
                         cell.SetCellValue(CStr(v))
                     Else
