@@ -318,34 +318,22 @@ Namespace Microsoft.Office.Interop.Excel
         Friend Sub New(sh As ISheet)
             Me.sh = sh
         End Sub
-        Public Property RightHeader As String
-            Get
-                Return sh.Header.Right
-            End Get
+        Public WriteOnly Property RightHeader As String
             Set(v As String)
                 sh.Header.Right = v
             End Set
         End Property
-        Public Property CenterHeader As String
-            Get
-                Return sh.Header.Center
-            End Get
+        Public WriteOnly Property CenterHeader As String
             Set(v As String)
                 sh.Header.Center = v
             End Set
         End Property
-        Public Property RightFooter As String
-            Get
-                Return sh.Footer.Right
-            End Get
+        Public WriteOnly Property RightFooter As String
             Set(v As String)
                 sh.Footer.Right = v
             End Set
         End Property
-        Public Property FirstPageNumber As Integer
-            Get
-                Return sh.PrintSetup.PageStart
-            End Get
+        Public WriteOnly Property FirstPageNumber As Integer
             Set(v As Integer)
                 sh.PrintSetup.PageStart = CShort(v)
                 sh.PrintSetup.UsePage = True
@@ -484,10 +472,10 @@ Namespace Microsoft.Office.Interop.Excel
             Dim wb As IWorkbook = ws.Book.Book
             For Each cell As ICell In EachCell(True)
                 Dim cur As IFont = cell.CellStyle.GetFont(wb)
-                Dim bold As Boolean = If(f.Has("Bold"), f.Bold, cur.IsBold)
-                Dim italic As Boolean = If(f.Has("Italic"), f.Italic, cur.IsItalic)
-                Dim height As Short = If(f.Has("Size"), CShort(f.Size * 20), CShort(cur.FontHeight))
-                Dim color As Short = If(f.Has("ColorIndex"), CShort(f.ColorIndex + 7), cur.Color)
+                Dim bold As Boolean = If(f.Has("Bold"), f.Values("Bold"), cur.IsBold)
+                Dim italic As Boolean = If(f.Has("Italic"), f.Values("Italic"), cur.IsItalic)
+                Dim height As Short = If(f.Has("Size"), CShort(f.Values("Size") * 20), CShort(cur.FontHeight))
+                Dim color As Short = If(f.Has("ColorIndex"), CShort(f.Values("ColorIndex") + 7), cur.Color)
                 Dim ul As FontUnderlineType = If(f.Has("Underline"), FontUnderlineType.Single, cur.Underline)
                 Dim nf As IFont = wb.FindFont(bold, color, height, cur.FontName, italic, cur.IsStrikeout, cur.TypeOffset, ul)
                 If nf Is Nothing Then
@@ -582,57 +570,38 @@ Namespace Microsoft.Office.Interop.Excel
     ' Font of a range or of a text box; each setting is applied at once by the owner.
     Public Class Font
         Private ReadOnly apply As Action(Of Font)
-        Private ReadOnly values As New Dictionary(Of String, Object)
+        Friend ReadOnly Values As New Dictionary(Of String, Object)
         Friend Sub New(apply As Action(Of Font))
             Me.apply = apply
         End Sub
         Friend Function Has(key As String) As Boolean
-            Return values.ContainsKey(key)
-        End Function
-        Private Function [Get](key As String) As Object
-            If values.ContainsKey(key) Then Return values(key)
-            Return Nothing
+            Return Values.ContainsKey(key)
         End Function
         Private Sub Put(key As String, v As Object)
-            values(key) = v
+            Values(key) = v
             apply(Me)
         End Sub
-        Public Property Bold As Boolean
-            Get
-                Return [Get]("Bold")
-            End Get
+        Public WriteOnly Property Bold As Boolean
             Set(v As Boolean)
                 Put("Bold", v)
             End Set
         End Property
-        Public Property Italic As Boolean
-            Get
-                Return [Get]("Italic")
-            End Get
+        Public WriteOnly Property Italic As Boolean
             Set(v As Boolean)
                 Put("Italic", v)
             End Set
         End Property
-        Public Property Size As Double
-            Get
-                Return [Get]("Size")
-            End Get
+        Public WriteOnly Property Size As Double
             Set(v As Double)
                 Put("Size", v)
             End Set
         End Property
-        Public Property ColorIndex As Integer
-            Get
-                Return [Get]("ColorIndex")
-            End Get
+        Public WriteOnly Property ColorIndex As Integer
             Set(v As Integer)
                 Put("ColorIndex", v)
             End Set
         End Property
-        Public Property Underline As Object
-            Get
-                Return [Get]("Underline")
-            End Get
+        Public WriteOnly Property Underline As Object
             Set(v As Object)
                 Put("Underline", v)
             End Set
@@ -897,8 +866,8 @@ Namespace Microsoft.Office.Interop.Excel
         Private Sub ApplyFont(f As Font)
             For Each p As XSSFTextParagraph In sp.TextParagraphs
                 For Each run As XSSFTextRun In p.TextRuns
-                    If f.Has("Size") Then run.FontSize = f.Size
-                    If f.Has("Bold") Then run.IsBold = f.Bold
+                    If f.Has("Size") Then run.FontSize = f.Values("Size")
+                    If f.Has("Bold") Then run.IsBold = f.Values("Bold")
                 Next
             Next
         End Sub
