@@ -50,4 +50,21 @@ Public Class DataFileTests
         Ui.Run(Sub() Assert.False(readExcelFile()), Answer(DialogResult.OK))
         Assert.Equal("残る邸", tINFO.Name)
     End Sub
+    <Fact>
+    Public Sub ClosingMainWindowWithUnsavedFileAsksAndSavesOnYes()
+        Dim file = NewBuilding("閉じる邸", 0)
+        IO.File.Delete(file)
+        Ui.Run(Sub() SaveDataAsNew(New SaveFileDialog), ChooseFile(file))
+        tINFO.Place = "変更後"
+        excelSaveFL = False
+        Dim main As New StartParent
+        Dim closing = GetType(Form).GetMethod("OnClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Ui.Run(Sub() closing.Invoke(main, {New ComponentModel.CancelEventArgs}), Answer(DialogResult.Yes))
+        Assert.Equal("データをExcelに保存しますか？", Messages(0))
+
+        releaseGlobals()
+        targetFileName = file
+        Ui.Run(Sub() Assert.True(readExcelFile()))
+        Assert.Equal("変更後", tINFO.Place)
+    End Sub
 End Class
