@@ -713,7 +713,7 @@ Public Class FrmWallT
             If tmpDt.Rows.Count = 0 Then Exit Try
 
             '削除確認
-            dlgRet = MsgBoxYN("選択されているデータを削除します。よろしいですか？", "YN")
+            dlgRet = MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q")
             If dlgRet = System.Windows.Forms.DialogResult.No Then Exit Try
 
             ' A row index of -1 comes from getTargetNo finding no component row. The user has

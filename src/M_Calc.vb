@@ -1105,7 +1105,7 @@ Module M_Calc
     ''' </summary>
     ''' <param name="dt"></param>
     ''' <returns></returns>
-    Private Function doRecalcWall(ByVal dt As DataTable, ByVal strFlr As String) As Boolean
+    Public Function doRecalcWall(ByVal dt As DataTable, ByVal strFlr As String) As Boolean
 
         Dim f As Decimal
         Const glWtype As Integer = 0        '壁
