@@ -33,7 +33,7 @@ Partial Class FrmWallN_CHK
         Me.Label1.Font = New System.Drawing.Font("MS UI Gothic", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Label1.Location = New System.Drawing.Point(12, 12)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(296, 16)
+        Me.Label1.Size = New System.Drawing.Size(296, 20)
         Me.Label1.TabIndex = 0
         Me.Label1.Text = "斜め壁の種類を選択して下さい"
         '

@@ -67,7 +67,7 @@ Public Class WallTests
     <Fact>
     Public Sub WallsAreAddedEditedAndSplitFromDiagonalWithKjAndPwiOfTheRecalculation()
         SetUpHouse()
-        Dim edit As String = "", totals As String = ""
+        Dim edit As String = "", totals As String = "", placeFixed As Boolean = False
         Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         OnWallScreen(Sub(f)
                          f.TabC.SelectedIndex = 0
@@ -112,7 +112,7 @@ Public Class WallTests
                                                End Sub),
                      Answer(DialogResult.OK),
                      OnDialog(Of FrmWallDetail)(Sub(d)
-                                                    Assert.False(d.txtWlen.Enabled)
+                                                    placeFixed = Not (d.cmbWname.Enabled Or d.txtWx.Enabled Or d.txtWy.Enabled Or d.txtWlen.Enabled)
                                                     d.txtJikuCode.Text = "G208"
                                                     d.cmbSetsugo.SelectedIndex = 2
                                                     d.btnExec.PerformClick()
@@ -135,6 +135,7 @@ Public Class WallTests
                       "1 0.000 4.000 1.500  その他  構造用合板（準耐力壁仕様）【胴縁仕様】 3.00 なし 0.60 2.70",
                       "1 4.000 0.000 0.910    0.60 窓型開口  0.55"}, got)
         Assert.StartsWith("斜め壁の登録が完了しました。", Messages.Single())
+        Assert.True(placeFixed)
     End Sub
 
     <Fact>
