@@ -24,10 +24,10 @@ Public Class WallTests
     End Sub
 
     ''' <summary>Opens the wall screen with the menu's button, works on it, then closes it.</summary>
-    Private Shared Sub OnWallScreen(ByVal work As Action(Of FrmWallT), ByVal ParamArray answers() As Action(Of Form))
+    Private Shared Sub OnWallScreen(ByVal work As Action(Of FrmWallT), ByVal ParamArray answers() As Reply)
         Dim menu As New FrmMenuMain
         menu.Show()
-        Dim all As New List(Of Action(Of Form)) From {
+        Dim all As New List(Of Reply) From {
             OnDialog(Of FrmWallT)(Sub(f)
                                       work(f)
                                       f.btnSave.PerformClick()
@@ -41,7 +41,7 @@ Public Class WallTests
     Private Shared Function Detail(ByVal x As String, ByVal y As String, ByVal len As String,
                                    Optional ByVal wall1 As String = "", Optional ByVal jiku As String = "",
                                    Optional ByVal wall2 As String = "", Optional ByVal kiso As Integer = 0,
-                                   Optional ByVal setsugo As Integer = 0, Optional ByVal kaikou As Integer = 0) As Action(Of Form)
+                                   Optional ByVal setsugo As Integer = 0, Optional ByVal kaikou As Integer = 0) As Reply
         Return OnDialog(Of FrmWallDetail)(Sub(d)
                                               d.txtWx.Text = x
                                               d.txtWy.Text = y
