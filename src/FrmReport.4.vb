@@ -320,7 +320,9 @@ Exit_SetPeDetail:
 
             dt.DefaultView.AllowNew = False
             gd.SetDataBinding(dt.DefaultView, "")
-            gd.CurrentRowIndex = 0
+            ' Mono refuses to set the current row before the grid's window exists, and the throw would
+            ' skip the area and moment labels below.
+            If gd.IsHandleCreated Then gd.CurrentRowIndex = 0
 
             ' The floor comes from the third character of the grid name: "gd1" is floor 1 and
             ' "gd2" is floor 2.
