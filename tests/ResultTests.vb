@@ -3,8 +3,8 @@ Imports System.Reflection
 ''' <summary>
 ''' 診断結果（メニューの「診断結果・印刷」→ FrmReport）：面積・壁・劣化度・算定方法が揃うまで断り、
 ''' 揃えば必要耐力 Qr・保有耐力 P・その他 Qe・低減係数 E・劣化度 D・各階各方向の評点と総合評点を出す。
-''' 建物は登録チェックの後ろから用意する：概要は外形ダイアログが残す tINFO、面積と劣化度は各画面を
-''' 操作して入れ、壁はデータファイル読込（getKabe_Data）と同じ表・列・書式で入れる。
+''' 建物は登録チェックの後ろから用意する：概要は外形ダイアログが残す tINFO、劣化度は劣化度画面を操作し、
+''' 面積は面積画面が残す表・配列・面積計に、壁はデータファイル読込（getKabe_Data）と同じ表・列・書式で入れる。
 ''' 期待値は FrmReport / M_Calc の式から手で求めたもの。
 ''' </summary>
 Public Class ResultTests
@@ -189,7 +189,7 @@ Public Class ResultTests
 
     ''' <summary>
     ''' 面積：面積画面（FrmNeedS）が残す表・配列・面積計に、各階1つの矩形 "a b lx ly" を入れる
-    ''' （1つ目が1F、2つ目が2F）。
+    ''' （1つ目が1F、2つ目が2F）。Mono では面積画面が空の表で開くと DataGrid 設定エラーを出すため画面は通さない。
     ''' </summary>
     Private Sub Areas(ByVal ParamArray floors() As String)
         For i = 0 To floors.Length - 1
