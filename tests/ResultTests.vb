@@ -181,6 +181,8 @@ Public Class ResultTests
         tINFO.Keijou1 = 2
         tINFO.Keijou2 = 2
         tINFO.Yuka = 0
+        tINFO.strKiso = tInfo_KisoCode(0)
+        tINFO.strYuka = tInfo_YukaCode(0)
         tINFO.Yane = 0
         tINFO.Sindan = 1
         tINFO.Keisan = keisan
