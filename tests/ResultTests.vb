@@ -168,6 +168,32 @@ Public Class ResultTests
         Assert.Equal(0, Cdt_X1.Rows.Count)
     End Sub
 
+    ''' <summary>
+    ''' プレビュー：PDF\＜物件名＞＜日時＞.pdf を書き、建物名と評点がそのページに出る。
+    ''' </summary>
+    <Fact>
+    Public Sub PreviewWritesPdfReportWithBuildingAndScores()
+        Outline(0, 1, 1)
+        Areas("8 6 0 0")
+        Walls({"0 6 1 2", "0 0 4 2", "2 3 2 2"}, {"0 0 3 2", "8 0 2 2", "4 2 1 2"})
+        Rekka()
+        targetFileName = IO.Path.Combine(Application.StartupPath, "試験邸.xlsx")
+        sindanINFO.genchouName = "調査一郎" : sindanINFO.genchouNo = "123456"
+        sindanINFO.kenshuName = "検収花子" : sindanINFO.kenshuNo = "654321"
+        sindanINFO.soudanNo1 = "111111"
+        Dim started = Now.AddSeconds(-1)
+        Ui.Run(Sub() menu.btnResult.PerformClick(),
+               OnDialog(Of FrmReport)(Sub(r)
+                                          r.btnPreview.PerformClick()
+                                          r.Close()
+                                      End Sub))
+        Dim pdf = IO.Directory.GetFiles(DRADETIX_PrintPdfFile, "試験邸*.pdf").Single(Function(f) IO.File.GetLastWriteTime(f) >= started)
+        Dim text = Process.Start(New ProcessStartInfo("pdftotext", """" & pdf.Replace("\", "/") & """ -") With {.UseShellExecute = False, .RedirectStandardOutput = True}).StandardOutput.ReadToEnd()
+        Assert.Contains("試験邸", text)
+        Assert.Contains("0.52", text)
+        Assert.Contains("0.71", text)
+    End Sub
+
     ''' <summary>建物概要：外形ダイアログ（FrmInfo）が残す tINFO。</summary>
     Private Sub Outline(ByVal flCnt As Integer, ByVal keisan As Integer, ByVal needT As Integer)
         tINFO.Name = "試験邸"
@@ -266,6 +292,9 @@ Public Class ResultTests
             Dim v = w.Split(" "c)
             Dim wType = If(v.Length > 4, CInt(v(4)), 0)
             Dim row = dt.NewRow
+            For Each c As DataColumn In dt.Columns
+                If c.DataType Is GetType(String) Then row(c) = ""
+            Next
             row("Wname") = dt.Rows.Count + 1
             row("Wx") = ketaMake(v(0), 3)
             row("Wy") = ketaMake(v(1), 3)
