@@ -598,7 +598,6 @@ Partial Module M_Common
                     ElseIf InStr(LCase(.FileName), ".xls") > 0 Then
                         targetFileName = .FileName
                     Else
-                        targetFileName = .FileName
                         Call MsgBoxErr("指定できるのはEXCELファイル（*.xlsまたは.xlsx）です。正しいファイルを指定して下さい")
                         Return False
                     End If
