@@ -61,10 +61,7 @@ Public Class InfoTests
                                                    f.btnNewFile.PerformClick()
                                                    f.btnClose.PerformClick()
                                                End Sub),
-               Sub(f)
-                   f.Controls.OfType(Of ComboBox).First(Function(c) c.Text = "").Text = "/tmp/refused.txt"
-                   f.Controls.OfType(Of Button).First(Function(b) b.Text = "Save").PerformClick()
-               End Sub,
+               ChooseFile(IO.Path.Combine(Application.StartupPath, "refused.txt")),
                Answer(DialogResult.OK))
         Assert.Equal({"指定できるのはEXCELファイル（*.xlsまたは.xlsx）です。正しいファイルを指定して下さい"}, Messages)
         Assert.Equal("", targetFileName)
