@@ -62,7 +62,7 @@ Public Class FrmNeedS
             ' input forms.
             dt.DefaultView.AllowNew = False
             gd.SetDataBinding(dt.DefaultView, "")
-            gd.CurrentRowIndex = 0
+            If dt.Rows.Count > 0 Then gd.CurrentRowIndex = 0
 
         Catch ex As Exception
             blnRtn = False
@@ -113,7 +113,7 @@ Public Class FrmNeedS
 
             dt.DefaultView.AllowNew = False
             gd.SetDataBinding(dt.DefaultView, "")
-            gd.CurrentRowIndex = 0
+            If dt.Rows.Count > 0 Then gd.CurrentRowIndex = 0
 
         Catch ex As Exception
             setListView_TR = False

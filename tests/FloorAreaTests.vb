@@ -1,0 +1,106 @@
+Imports System.Reflection
+
+''' <summary>
+''' The menu as a passed registration check and a new building outline leave it: the diagnoser is
+''' set, the ini is read, the globals are cleared as 新規 does, and tINFO is set as the outline
+''' dialog would.
+''' </summary>
+Public Module MenuStart
+    Public Function OpenMenu(ByVal flCnt As Integer, ByVal tiku As String) As FrmMenuMain
+        sindanINFO.sindanNo = "123456"
+        sindanINFO.sindanName = "山田　太郎"
+        Assert.True(getIniDat())
+        releaseGlobals()
+        targetFileName = "new"
+        tINFO.Name = "試験邸"
+        tINFO.FlCnt = flCnt
+        tINFO.Tiku = tiku
+        tINFO.Sindan = 1
+        Dim menu As New FrmMenuMain
+        menu.Show()
+        Return menu
+    End Function
+
+    ''' <summary>Raises a control's event as a user's click would, through its On... method.</summary>
+    Public Sub Raise(ByVal ctl As Control, ByVal onMethod As String, Optional ByVal e As EventArgs = Nothing)
+        If e Is Nothing Then e = EventArgs.Empty
+        ctl.GetType().GetMethod(onMethod, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(ctl, {e})
+    End Sub
+
+    Public Sub ClickLink(ByVal lnk As LinkLabel)
+        Raise(lnk, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(lnk.Links(0)))
+    End Sub
+End Module
+
+''' <summary>
+''' Floor areas: rectangles and triangles on 1F and 2F through their input dialogs, the totals,
+''' edit, delete, save and cancel.
+''' </summary>
+Public Class FloorAreaTests
+
+    Private Shared Function Square(ByVal lx As String, ByVal ly As String, ByVal a As String, ByVal b As String, Optional ByVal bal As Boolean = False) As Action(Of Form)
+        Return OnDialog(Of SfrmSqInput)(Sub(d)
+                                            d.txt_lx.Text = lx
+                                            d.txt_ly.Text = ly
+                                            d.txt_a.Text = a
+                                            d.txt_b.Text = b
+                                            d.chkBal.Checked = bal
+                                            d.btnExec.PerformClick()
+                                            d.Close()
+                                        End Sub)
+    End Function
+
+    Private Shared Function Triangle(ParamArray xy() As String) As Action(Of Form)
+        Return OnDialog(Of SfrmTrSInput)(Sub(d)
+                                             d.txt_x1.Text = xy(0) : d.txt_y1.Text = xy(1)
+                                             d.txt_x2.Text = xy(2) : d.txt_y2.Text = xy(3)
+                                             d.txt_x3.Text = xy(4) : d.txt_y3.Text = xy(5)
+                                             d.btnExec.PerformClick()
+                                             d.Close()
+                                         End Sub)
+    End Function
+
+    <Fact>
+    Public Sub AreasOfBothFloorsAreAddedEditedDeletedAndSaved()
+        Dim menu = OpenMenu(1, "20")
+        Dim s1, s2 As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkTr)
+                                         f.tabS.SelectedIndex = 1
+                                         ClickLink(f.linkSq2)
+                                         ClickLink(f.linkTr2)
+                                         f.tabS.SelectedIndex = 0
+                                         f.gd1.CurrentRowIndex = 0
+                                         Raise(f.gd1, "OnDoubleClick")
+                                         Raise(f.gdTr1, "OnClick")
+                                         f.btnDelete.PerformClick()
+                                         s1 = f.txtS1.Text
+                                         s2 = f.txtS2.Text
+                                         f.btnSave.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Square("4", "0", "2", "3", True), Triangle("0", "0", "3", "0", "0", "4"),
+               Square("0", "0", "4", "4"), Triangle("0", "0", "2", "0", "0", "2"),
+               OnDialog(Of SfrmSqInput)(Sub(d)
+                                            Assert.Equal("4.000", d.txt_a.Text)
+                                            d.txt_a.Text = "5"
+                                            d.btnExec.PerformClick()
+                                            d.Close()
+                                        End Sub),
+               Answer(DialogResult.Yes))
+        menu.Close()
+        Assert.Empty(Messages.Where(Function(m) m.StartsWith("UNEXPECTED")))
+        ' 5×5 + 2×3×0.4 (balcony), the triangle deleted; 4×4 + 2.
+        Assert.Equal("27.400", s1)
+        Assert.Equal("18.000", s2)
+        Assert.Equal(27.4D, needTINFO.S1)
+        Assert.Equal(18D, needTINFO.S2)
+        Assert.Equal(2, flSINFO_1.Length)
+        Assert.Equal(5D, flSINFO_1(0).la)
+        Assert.Equal("●", flSINFO_1(1).bal)
+        Assert.Empty(flTRSINFO_1)
+        Assert.Single(flTRSINFO_2)
+    End Sub
+End Class
