@@ -63,7 +63,7 @@ Public Class FloorAreaTests
     <Fact>
     Public Sub AreasOfBothFloorsAreAddedEditedDeletedAndSaved()
         Dim menu = OpenMenu(1, "20")
-        Dim s1, s2 As String
+        Dim s1, s2, editA As String
         Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
                OnDialog(Of FrmNeedS)(Sub(f)
                                          ClickLink(f.linkSq)
@@ -84,7 +84,7 @@ Public Class FloorAreaTests
                Square("0", "0", "4", "5"), Square("4", "0", "2", "3", True), Triangle("0", "0", "3", "0", "0", "4"),
                Square("0", "0", "4", "4"), Triangle("0", "0", "2", "0", "0", "2"),
                OnDialog(Of SfrmSqInput)(Sub(d)
-                                            Assert.Equal("4.000", d.txt_a.Text)
+                                            editA = d.txt_a.Text
                                             d.txt_a.Text = "5"
                                             d.btnExec.PerformClick()
                                             d.Close()
@@ -92,6 +92,7 @@ Public Class FloorAreaTests
                Answer(DialogResult.Yes))
         menu.Close()
         Assert.Empty(Messages.Where(Function(m) m.StartsWith("UNEXPECTED")))
+        Assert.Equal("4.000", editA)
         ' 5×5 + 2×3×0.4 (balcony), the triangle deleted; 4×4 + 2.
         Assert.Equal("27.400", s1)
         Assert.Equal("18.000", s2)
@@ -102,5 +103,66 @@ Public Class FloorAreaTests
         Assert.Equal("●", flSINFO_1(1).bal)
         Assert.Empty(flTRSINFO_1)
         Assert.Single(flTRSINFO_2)
+    End Sub
+
+    <Fact>
+    Public Sub InputDialogsRefuseMissingCoordinates()
+        Dim menu = OpenMenu(1, "20")
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkTr)
+                                         f.btnClose.PerformClick()
+                                     End Sub),
+               OnDialog(Of SfrmSqInput)(Sub(d)
+                                            d.txt_a.Text = "4"
+                                            d.btnExec.PerformClick()
+                                            d.Close()
+                                        End Sub),
+               Answer(DialogResult.OK),
+               OnDialog(Of SfrmTrSInput)(Sub(d)
+                                             d.txt_x1.Text = "1"
+                                             d.btnExec.PerformClick()
+                                             d.Close()
+                                         End Sub),
+               Answer(DialogResult.OK))
+        menu.Close()
+        Assert.Equal({"座標はすべてセットして下さい", "座標はすべてセットして下さい"}, Messages)
+        Assert.Equal(0, Sdt01.Rows.Count)
+        Assert.Equal(0, STRdt01.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OneStoreyCancelAndRefusedDeleteKeepRowsButNotTheExtraArea()
+        Dim menu = OpenMenu(0, "20")
+        Dim s2Enabled As Boolean
+        Dim rows As Integer
+        Dim s1, s1ex As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         s2Enabled = f.S2.Enabled
+                                         ClickLink(f.linkSq)
+                                         f.txtS1_ex.Text = "3"
+                                         Raise(f.gd1, "OnClick")
+                                         f.btnDelete.PerformClick()
+                                         f.btnClose.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Answer(DialogResult.No))
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         rows = f.gd1.BindingContext(f.gd1.DataSource).Count
+                                         s1 = f.txtS1.Text
+                                         s1ex = f.txtS1_ex.Text
+                                         f.btnClose.PerformClick()
+                                     End Sub))
+        menu.Close()
+        Assert.Empty(Messages)
+        Assert.False(s2Enabled)
+        Assert.Equal(1, rows)
+        Assert.Equal("20.000", s1)
+        Assert.Equal("", s1ex)
+        Assert.Null(Sdt02)
+        Assert.Equal(20D, needTINFO.S1)
+        Assert.Equal(0D, needTINFO.S1_ex)
     End Sub
 End Class
