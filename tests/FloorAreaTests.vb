@@ -38,7 +38,7 @@ End Module
 ''' </summary>
 Public Class FloorAreaTests
 
-    Private Shared Function Square(ByVal lx As String, ByVal ly As String, ByVal a As String, ByVal b As String, Optional ByVal bal As Boolean = False) As Action(Of Form)
+    Private Shared Function Square(ByVal lx As String, ByVal ly As String, ByVal a As String, ByVal b As String, Optional ByVal bal As Boolean = False) As Reply
         Return OnDialog(Of SfrmSqInput)(Sub(d)
                                             d.txt_lx.Text = lx
                                             d.txt_ly.Text = ly
@@ -50,7 +50,7 @@ Public Class FloorAreaTests
                                         End Sub)
     End Function
 
-    Private Shared Function Triangle(ParamArray xy() As String) As Action(Of Form)
+    Private Shared Function Triangle(ParamArray xy() As String) As Reply
         Return OnDialog(Of SfrmTrSInput)(Sub(d)
                                              d.txt_x1.Text = xy(0) : d.txt_y1.Text = xy(1)
                                              d.txt_x2.Text = xy(2) : d.txt_y2.Text = xy(3)

@@ -13,8 +13,8 @@ Public Class OrgWallTests
     End Sub
 
     ''' <summary>Opens the wall screen, clicks 部材設定 and works on the member form it shows.</summary>
-    Private Shared Sub OnMembers(ByVal menu As FrmMenuMain, ByVal work As Action(Of SfrmOrgWallSet), ByVal ParamArray answers() As Action(Of Form))
-        Dim all As New List(Of Action(Of Form))
+    Private Shared Sub OnMembers(ByVal menu As FrmMenuMain, ByVal work As Action(Of SfrmOrgWallSet), ByVal ParamArray answers() As Reply)
+        Dim all As New List(Of Reply)
         all.Add(OnDialog(Of FrmWallT)(Sub(w)
                                           w.btnBuzai.PerformClick()
                                           Dim f = Application.OpenForms.OfType(Of SfrmOrgWallSet).Last()
