@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' 診断結果（メニューの「診断結果・印刷」→ FrmReport）：面積・壁・劣化度・算定方法が揃うまで断り、
 ''' 揃えば必要耐力 Qr・保有耐力 P・その他 Qe・低減係数 E・劣化度 D・各階各方向の評点と総合評点を出す。
@@ -350,9 +348,4 @@ Public Class ResultTests
     Private Shared Function Shown(ByVal s As Dictionary(Of String, String), ByVal names As String) As String
         Return String.Join(" ", names.Split(" "c).Select(Function(n) If(n = "|", n, s(n))))
     End Function
-
-    Private Shared Sub ClickLink(ByVal l As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).
-            Invoke(l, {New LinkLabelLinkClickedEventArgs(l.Links(0))})
-    End Sub
 End Class
