@@ -165,6 +165,8 @@ Public Class FrmCT
         dRow("Wtype") = datVal(7)
 
         ' The new row joins the table only after all fields are set.
+        ' Mono の DataGrid は空の表に連結したまま最初の行が入ると以後の行選択を受け付けないため、追加の間は外す（下で再連結）
+        If dt.Rows.Count = 0 Then dg.SetDataBinding(Nothing, "")
         If loadType = "new" Then dt.Rows.Add(dRow)
 
         ' Without this the grid shows an append row, and the row count would no longer match the

@@ -444,6 +444,8 @@ Public Class FrmNeedS
             End If
 
             If loadType = "new" Then
+                ' Mono の DataGrid は空の表に連結したまま最初の行が入ると以後の行選択を受け付けないため、追加の間は外す（下で再連結）
+                If dt.Rows.Count = 0 Then dg.SetDataBinding(Nothing, "")
                 dt.Rows.Add(dr)
             End If
             ' The view is rebound and the cursor reset to row 0 after every insert or edit.

@@ -324,6 +324,8 @@ Public Class FrmWallT
             drNew("Ktype") = datSonota(1)        '開口部
             drNew("KtypeName") = kabeInfo_kType(CInt(datSonota(1)))        '開口部
 
+            ' Mono の DataGrid は空の表に連結したまま最初の行が入ると以後の行選択を受け付けないため、追加の間は外す（下で再連結）
+            If dt.Rows.Count = 0 Then dg.SetDataBinding(Nothing, "")
             If loadType = "new" Then dt.Rows.Add(drNew)
             ' This stops the grid from showing an extra blank row for new entries.
             dt.DefaultView.AllowNew = False
@@ -471,6 +473,8 @@ Public Class FrmWallT
 
             drNew("Sita") = ketaMake(CStr(Sita), 0)
 
+            ' Mono の DataGrid は空の表に連結したまま最初の行が入ると以後の行選択を受け付けないため、追加の間は外す（下で再連結）
+            If dt.Rows.Count = 0 Then dg.SetDataBinding(Nothing, "")
             If loadType = "new" Then dt.Rows.Add(drNew)
             dt.DefaultView.AllowNew = False
 

@@ -184,6 +184,8 @@ Public Class SfrmOrgWallSet
                     buzaiRow.Item("kijunT") = wallListOrg(OrgCnt - 1).kijunT
                     buzaiRow.Item("category") = cntCategory(wallListOrg(OrgCnt - 1).category)
 
+                    ' Mono の DataGrid は空の表に連結したまま最初の行が入ると以後の行選択を受け付けないため、追加の間は外す（下で再連結）
+                    If SBdt.Rows.Count = 0 Then gdBuzai.SetDataBinding(Nothing, "")
                     SBdt.Rows.Add(buzaiRow)
 
                     SBdt.DefaultView.AllowNew = False

@@ -106,6 +106,34 @@ Public Class FloorAreaTests
     End Sub
 
     <Fact>
+    Public Sub SecondRowIsEditedOnTheFirstVisit()
+        Dim menu = OpenMenu(1, "20")
+        Dim editA, s1 As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkSq)
+                                         f.gd1.CurrentRowIndex = 1
+                                         Raise(f.gd1, "OnDoubleClick")
+                                         s1 = f.txtS1.Text
+                                         f.btnClose.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Square("4", "0", "2", "3"),
+               OnDialog(Of SfrmSqInput)(Sub(d)
+                                            editA = d.txt_a.Text
+                                            d.txt_a.Text = "6"
+                                            d.btnExec.PerformClick()
+                                            d.Close()
+                                        End Sub))
+        menu.Close()
+        Assert.Equal("2.000", editA)
+        Assert.Equal(4D, flSINFO_1(0).la)
+        Assert.Equal(6D, flSINFO_1(1).la)
+        ' 4×5 + 6×3.
+        Assert.Equal("38.000", s1)
+    End Sub
+
+    <Fact>
     Public Sub InputDialogsRefuseMissingCoordinates()
         Dim menu = OpenMenu(1, "20")
         Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
