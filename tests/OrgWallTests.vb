@@ -40,8 +40,7 @@ Public Class OrgWallTests
                             Fill(f, "a001", "独自壁A", "2.5", 2)
                             Fill(f, "A002", "独自壁B", "1.2", 3)
                         End Sub, Answer(DialogResult.Yes), Answer(DialogResult.Yes))
-        ' Opened again, since Mono's DataGrid keeps its first row current once rows are added to a
-        ' grid that opened empty.
+        ' Opened again: the members come back from BUZAI.ini.
         OnMembers(menu, Sub(f)
                             f.gdBuzai.CurrentRowIndex = 0
                             Raise(f.gdBuzai, "OnDoubleClick")
