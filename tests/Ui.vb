@@ -14,7 +14,15 @@ Public Module Ui
         Dim handled As New HashSet(Of Form)
         Messages.Clear()
         Dim tm As New Timer With {.Interval = 150}
+        Dim deadline = Now.AddSeconds(120)
         AddHandler tm.Tick, Sub()
+                                If Now > deadline Then
+                                    ' A window that no reply moves on: close it, so the test fails instead of hanging.
+                                    For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                        Messages.Add("TIMEOUT " & f.GetType().Name & ": " & MessageText(f))
+                                        f.Close()
+                                    Next
+                                End If
                                 Dim top = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Modal AndAlso f.Visible AndAlso Not handled.Contains(f))
                                 If top Is Nothing Then Exit Sub
                                 handled.Add(top)
@@ -44,7 +52,7 @@ Public Module Ui
             tm.Stop()
             tm.Dispose()
         End Try
-        Assert.True(pending.Count = 0 AndAlso Not Messages.Any(Function(m) m.StartsWith("UNEXPECTED") OrElse m.StartsWith("ERROR")),
+        Assert.True(pending.Count = 0 AndAlso Not Messages.Any(Function(m) m.StartsWith("UNEXPECTED") OrElse m.StartsWith("ERROR") OrElse m.StartsWith("TIMEOUT")),
                     "dialogs not shown: " & pending.Count & " | " & String.Join(" | ", Messages))
     End Sub
 
