@@ -345,7 +345,7 @@ Public Class FrmCT
             Exit Sub
         End If
 
-        If MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q") = DialogResult.No Then
+        If MsgBoxYN("選択されているデータを削除します。よろしいですか？", "YN") = DialogResult.No Then
             Exit Sub
         End If
 

@@ -332,7 +332,8 @@ Public Class FrmWallT
 
             dg.SetDataBinding(dt.DefaultView, "")
             ' After rebinding, the selection moves back to the first row.
-            dg.CurrentRowIndex = 0
+            ' Mono refuses this while the grid's tab has not been shown yet (a component made from the diagonal tab).
+            If dg.IsHandleCreated Then dg.CurrentRowIndex = 0
 
             'PWi,Qeを所定のテキストボックスに転記
             txtPwi.Text = GetPwQe(dt, dg, 0)
@@ -717,7 +718,7 @@ Public Class FrmWallT
             If tmpDt.Rows.Count = 0 Then Exit Try
 
             '削除確認
-            dlgRet = MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q")
+            dlgRet = MsgBoxYN("選択されているデータを削除します。よろしいですか？", "YN")
             If dlgRet = System.Windows.Forms.DialogResult.No Then Exit Try
 
             ' A row index of -1 comes from getTargetNo finding no component row. The user has

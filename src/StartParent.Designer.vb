@@ -4,6 +4,8 @@ Partial Class StartParent
     ' フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            ' Mono は Load 中に破棄されたフォームにもメニューを設定しようとして例外となるため、メニューを外す
+            Me.Menu = Nothing
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If

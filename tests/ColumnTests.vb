@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class ColumnTests
     <Fact>
-    Public Sub ColumnsAreAddedEditedAndDeletedWithQcFromTheTables()
+    Public Sub ColumnsAreAddedEditedAndDeletedAtOnceWithQcFromTheTables()
         sindanINFO.sindanNo = "1234567"
         sindanINFO.sindanName = "山田　太郎"
         getIniDat()
@@ -33,13 +33,11 @@ Public Class ColumnTests
                                            d.txtS1.Text = "180"
                                            d.txttw.Text = "4"
                                            d.btnExec.PerformClick()
-                                       End Sub),
-               Answer(DialogResult.Yes))
+                                       End Sub))
         menu.Close()
 
         ' 0.39 = cTai1(2, 1), 2.98 = ckTai2(4, 2), 0.93 = cTai1(5, 3)
         Assert.Equal({"3.37", "3.91"}, totals)
-        Assert.StartsWith("選択されているデータを削除します", Messages(0))
         Assert.Equal(1, Cdt_X1.Rows.Count)
         Assert.Equal({"C1", "1.00", "2.00", "180", "4", "1.0", "0.93", "垂れ壁"}, Cdt_X1.Rows(0).ItemArray.Cast(Of String))
     End Sub

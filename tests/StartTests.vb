@@ -8,8 +8,8 @@ Public Class StartTests
         System.IO.File.Delete(Application.StartupPath & "\regWhite.dat")
         sindanINFO.sindanNo = ""
         Dim frm As New StartParent
-        ' The form disposes itself in Load; Mono then fails to set the menu of the disposed window.
-        Ui.Run(Sub() Record.Exception(Sub() frm.Show()),
+        ' The form disposes itself in Load, and the start ends without an exception.
+        Ui.Run(Sub() frm.Show(),
                Answer(DialogResult.OK),
                OnDialog(Of FrmEntry)(Sub(f)
                                          f.btnCheck.PerformClick()

@@ -139,7 +139,7 @@ Public Class WallTests
     End Sub
 
     <Fact>
-    Public Sub DeleteAsksAgainAndKeepsTheWallOnNo()
+    Public Sub DeleteAsksOnceAndKeepsTheWallOnNo()
         SetUpHouse()
         Dim counts As New List(Of Integer)
         OnWallScreen(Sub(f)
@@ -150,11 +150,39 @@ Public Class WallTests
                          counts.Add(Wdt_X1.Rows.Count)
                      End Sub,
                      Detail("0", "0", "2", wall1:="G301"),
-                     Answer(DialogResult.Yes), Answer(DialogResult.No),
-                     Answer(DialogResult.Yes), Answer(DialogResult.Yes))
+                     Answer(DialogResult.No), Answer(DialogResult.Yes))
         Assert.Equal({1, 0}, counts)
-        Assert.Equal("選択されているデータを削除します。よろしいですか？", Messages(1))
-        Assert.Equal("選択されているデータを削除します。よろしいですか？", Messages(3))
+        Assert.Equal(2, Messages.Count)
+    End Sub
+
+    <Fact>
+    Public Sub DiagonalDeleteAsksOnceAndRemovesBothComponents()
+        SetUpHouse()
+        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Dim counts As New List(Of Integer)
+        OnWallScreen(Sub(f)
+                         f.TabC.SelectedIndex = 4
+                         f.txtXs.Text = "0" : f.txtYs.Text = "7" : f.txtXe.Text = "2" : f.txtYe.Text = "9"
+                         f.cmbEntry.PerformClick()
+                         f.cmbAddX.PerformClick()
+                         click.Invoke(f.gdN1, {EventArgs.Empty})
+                         f.cmbAddY.PerformClick()
+                         counts.AddRange({Wdt_N1.Rows.Count, Wdt_X1.Rows.Count, Wdt_Y1.Rows.Count})
+                         click.Invoke(f.gdN1, {EventArgs.Empty})
+                         f.btnDel_N.PerformClick()
+                         counts.AddRange({Wdt_N1.Rows.Count, Wdt_X1.Rows.Count, Wdt_Y1.Rows.Count})
+                     End Sub,
+                     OnDialog(Of FrmWallN_CHK)(Sub(c)
+                                                   c.rdoSujikai.Checked = True
+                                                   c.btnExec.PerformClick()
+                                               End Sub),
+                     Answer(DialogResult.OK),
+                     OnDialog(Of FrmWallDetail)(Sub(d) d.btnExec.PerformClick()),
+                     OnDialog(Of FrmWallDetail)(Sub(d) d.btnExec.PerformClick()),
+                     Answer(DialogResult.Yes), Answer(DialogResult.OK))
+        Assert.Equal({1, 1, 1, 0, 0, 0}, counts)
+        Assert.StartsWith("選択された斜め壁データを削除します", Messages(1))
+        Assert.Equal("データが正しく削除されました", Messages(2))
     End Sub
 
     <Fact>
