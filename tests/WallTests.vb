@@ -59,6 +59,20 @@ Public Class WallTests
                                           End Sub)
     End Function
 
+    ''' <summary>Picks brace or board in the diagonal wall's member choice and clicks OK.</summary>
+    Private Shared Function Member(ByVal brace As Boolean) As Reply
+        Return OnDialog(Of FrmWallN_CHK)(Sub(c)
+                                             c.rdoSujikai.Checked = brace
+                                             c.rdoMenzai.Checked = Not brace
+                                             c.btnExec.PerformClick()
+                                         End Sub)
+    End Function
+
+    ''' <summary>Clicks a grid as the user does to pick its current row again (the grid has no PerformClick).</summary>
+    Private Shared Sub PickRow(ByVal grid As DataGrid)
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
     Private Shared Function Cells(ByVal dt As DataTable, ByVal row As Integer) As String
         Dim r As DataRow = dt.Rows(row)
         Return String.Join(" ", r("Wname"), r("Wx"), r("Wy"), r("Wlen"), r("W1"), r("Jiku"), r("W2"), r("SumC"), r("KtypeName"), r("fVal"), r("pwi"))
@@ -68,7 +82,6 @@ Public Class WallTests
     Public Sub WallsAreAddedEditedAndSplitFromDiagonalWithKjAndPwiOfTheRecalculation()
         SetUpHouse()
         Dim edit As String = "", totals As String = "", placeFixed As Boolean = False
-        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         OnWallScreen(Sub(f)
                          f.TabC.SelectedIndex = 0
                          f.btnDetail.PerformClick()
@@ -84,8 +97,7 @@ Public Class WallTests
                          f.txtXs.Text = "1" : f.txtYs.Text = "1" : f.txtXe.Text = "2" : f.txtYe.Text = "2"
                          f.cmbEntry.PerformClick()
                          f.cmbAddX.PerformClick()
-                         ' The user picks the diagonal wall's row again (the grid has no PerformClick).
-                         click.Invoke(f.gdN1, {EventArgs.Empty})
+                         PickRow(f.gdN1)
                          f.cmbAddY.PerformClick()
                          totals = f.txtPwiX1.Text & " " & f.txtQeY1.Text
                      End Sub,
@@ -106,10 +118,7 @@ Public Class WallTests
                                                     d.btnExec.PerformClick()
                                                 End Sub),
                      Detail("4", "0", "0.91", kaikou:=1),
-                     OnDialog(Of FrmWallN_CHK)(Sub(c)
-                                                   c.rdoSujikai.Checked = True
-                                                   c.btnExec.PerformClick()
-                                               End Sub),
+                     Member(brace:=True),
                      Answer(DialogResult.OK),
                      OnDialog(Of FrmWallDetail)(Sub(d)
                                                     placeFixed = Not (d.cmbWname.Enabled Or d.txtWx.Enabled Or d.txtWy.Enabled Or d.txtWlen.Enabled)
@@ -158,24 +167,20 @@ Public Class WallTests
     <Fact>
     Public Sub DiagonalDeleteAsksOnceAndRemovesBothComponents()
         SetUpHouse()
-        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         Dim counts As New List(Of Integer)
         OnWallScreen(Sub(f)
                          f.TabC.SelectedIndex = 4
                          f.txtXs.Text = "0" : f.txtYs.Text = "7" : f.txtXe.Text = "2" : f.txtYe.Text = "9"
                          f.cmbEntry.PerformClick()
                          f.cmbAddX.PerformClick()
-                         click.Invoke(f.gdN1, {EventArgs.Empty})
+                         PickRow(f.gdN1)
                          f.cmbAddY.PerformClick()
                          counts.AddRange({Wdt_N1.Rows.Count, Wdt_X1.Rows.Count, Wdt_Y1.Rows.Count})
-                         click.Invoke(f.gdN1, {EventArgs.Empty})
+                         PickRow(f.gdN1)
                          f.btnDel_N.PerformClick()
                          counts.AddRange({Wdt_N1.Rows.Count, Wdt_X1.Rows.Count, Wdt_Y1.Rows.Count})
                      End Sub,
-                     OnDialog(Of FrmWallN_CHK)(Sub(c)
-                                                   c.rdoSujikai.Checked = True
-                                                   c.btnExec.PerformClick()
-                                               End Sub),
+                     Member(brace:=True),
                      Answer(DialogResult.OK),
                      OnDialog(Of FrmWallDetail)(Sub(d) d.btnExec.PerformClick()),
                      OnDialog(Of FrmWallDetail)(Sub(d) d.btnExec.PerformClick()),
@@ -189,11 +194,6 @@ Public Class WallTests
     Public Sub DiagonalWallOf07IsABoardNotABraceAnd12IsABrace()
         SetUpHouse()
         Dim counts As New List(Of Integer)
-        Dim choose = Function(brace As Boolean) OnDialog(Of FrmWallN_CHK)(Sub(c)
-                                                                              c.rdoSujikai.Checked = brace
-                                                                              c.rdoMenzai.Checked = Not brace
-                                                                              c.btnExec.PerformClick()
-                                                                          End Sub)
         OnWallScreen(Sub(f)
                          f.TabC.SelectedIndex = 4
                          For Each xy In {"0.42 0.56", "0.42 0.56", "0.42 0.56", "0.72 0.96"}
@@ -203,10 +203,10 @@ Public Class WallTests
                              counts.Add(Wdt_N1.Rows.Count)
                          Next
                      End Sub,
-                     choose(True), Answer(DialogResult.OK),
+                     Member(brace:=True), Answer(DialogResult.OK),
                      OnDialog(Of FrmWallN_CHK)(Sub(c) c.btnClose.PerformClick()), Answer(DialogResult.OK),
-                     choose(False), Answer(DialogResult.OK),
-                     choose(True), Answer(DialogResult.OK))
+                     Member(brace:=False), Answer(DialogResult.OK),
+                     Member(brace:=True), Answer(DialogResult.OK))
         Assert.Equal({0, 0, 1, 2}, counts)
         Assert.Equal("筋交の場合、壁長は0.9m以上になるように座標を設定してください", Messages(0))
         Assert.Equal("筋交の場合、壁長は0.9m以上になるように座標を設定してください", Messages(1))
