@@ -361,7 +361,7 @@ Partial Class FrmCT
         'FrmCT
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(7, 15)
-        Me.ClientSize = New System.Drawing.Size(928, 613)
+        Me.ClientSize = New System.Drawing.Size(941, 761)
         Me.Controls.Add(Me.btnEdit)
         Me.Controls.Add(Me.btnDel)
         Me.Controls.Add(Me.btnDetail)
