@@ -355,6 +355,14 @@ Public Class FrmCT
 
         tmpdg.SetDataBinding(tmpDt.DefaultView, "")
 
+        ' 壁小計算出
+        Dim txtPei As TextBox = Nothing
+        If tmpdg Is gdX1 Then txtPei = txtPeiX1
+        If tmpdg Is gdY1 Then txtPei = txtPeiY1
+        If tmpdg Is gdX2 Then txtPei = txtPeiX2
+        If tmpdg Is gdY2 Then txtPei = txtPeiY2
+        If txtPei IsNot Nothing Then txtPei.Text = getPc(tmpDt, tmpdg)
+
     End Sub
 
 End Class
