@@ -32,9 +32,8 @@ Public Class FrmMenuMain
 
         If saveExcelFile() Then
             MsgBoxYN(targetFileName & "にデータを保存しました。", "INFO")
+            excelSaveFL = True
         End If
-
-        excelSaveFL = True
     End Sub
 
     Private Sub btnResult_Click(sender As Object, e As EventArgs) Handles btnResult.Click
