@@ -377,7 +377,7 @@ Public Class FrmNeedS
                 ' With no visible rows the row number stays 0. It is ignored for "new" because a
                 ' fresh row is appended.
                 If tgtGd.VisibleRowCount > 0 Then
-                    gdRowNum = tgtGd.CurrentCell.RowNumber
+                    gdRowNum = viewToTableRow(setDt, tgtGd.CurrentCell.RowNumber)
                 End If
                 setDataToGd(setDt, tgtGd, loadType, gdRowNum)
                 ' The storey total is recomputed from both the rectangle table and the triangle
@@ -388,7 +388,7 @@ Public Class FrmNeedS
 
             Case 1
                 If tgtGd2.VisibleRowCount > 0 Then
-                    gdRowNum = tgtGd2.CurrentCell.RowNumber
+                    gdRowNum = viewToTableRow(setDt2, tgtGd2.CurrentCell.RowNumber)
                 End If
                 setDataToGd(setDt2, tgtGd2, loadType, gdRowNum)
                 needTINFO.S2 = getValS(Sdt02, loadType) + getValS_TR(STRdt02, loadType)
@@ -770,20 +770,20 @@ Public Class FrmNeedS
     End Sub
 
     Private Sub gdTr1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdTr1.DoubleClick
-        ' The grid's row number is used directly as the DataTable row index.
-        EditData_Tr(STRdt01, gdTr1.CurrentCell.RowNumber)
+        ' The grid's row number is mapped through the view to the DataTable row index.
+        EditData_Tr(STRdt01, viewToTableRow(STRdt01, gdTr1.CurrentCell.RowNumber))
     End Sub
 
     Private Sub gdTr2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdTr2.DoubleClick
-        EditData_Tr(STRdt02, gdTr2.CurrentCell.RowNumber)
+        EditData_Tr(STRdt02, viewToTableRow(STRdt02, gdTr2.CurrentCell.RowNumber))
     End Sub
 
     Private Sub gd1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gd1.DoubleClick
-        EditData_Sq(Sdt01, gd1.CurrentCell.RowNumber)
+        EditData_Sq(Sdt01, viewToTableRow(Sdt01, gd1.CurrentCell.RowNumber))
     End Sub
 
     Private Sub gd2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gd2.DoubleClick
-        EditData_Sq(Sdt02, gd2.CurrentCell.RowNumber)
+        EditData_Sq(Sdt02, viewToTableRow(Sdt02, gd2.CurrentCell.RowNumber))
     End Sub
 
     '選択データ削除
@@ -798,14 +798,14 @@ Public Class FrmNeedS
                 ' is deleted, but the total is still recomputed.
                 If delShape = "SQ" Then
                     tmpDt = Sdt01
-                    tmpIdx = gd1.CurrentCell.RowNumber
+                    tmpIdx = viewToTableRow(tmpDt, gd1.CurrentCell.RowNumber)
                     tmpgd = gd1
                     DelData(tmpDt, tmpIdx, tmpgd) '関数内で参照渡しされて呼び出し元のtmpが書き換えられる
                     setInfoStructure(tmpDt)
                     Sdt01 = tmpDt
                 ElseIf delShape = "TR" Then
                     tmpDt = STRdt01
-                    tmpIdx = gdTr1.CurrentCell.RowNumber
+                    tmpIdx = viewToTableRow(tmpDt, gdTr1.CurrentCell.RowNumber)
                     tmpgd = gdTr1
                     DelData(tmpDt, tmpIdx, tmpgd) '関数内で参照渡しされて呼び出し元のtmpが書き換えられる
                     setInfoStructure(tmpDt)
@@ -818,14 +818,14 @@ Public Class FrmNeedS
             Case 1
                 If delShape = "SQ" Then
                     tmpDt = Sdt02
-                    tmpIdx = gd2.CurrentCell.RowNumber
+                    tmpIdx = viewToTableRow(tmpDt, gd2.CurrentCell.RowNumber)
                     tmpgd = gd2
                     DelData(tmpDt, tmpIdx, tmpgd) '関数内で参照渡しされて呼び出し元のtmpが書き換えられる
                     setInfoStructure(tmpDt)
                     Sdt02 = tmpDt
                 ElseIf delShape = "TR" Then
                     tmpDt = STRdt02
-                    tmpIdx = gdTr2.CurrentCell.RowNumber
+                    tmpIdx = viewToTableRow(tmpDt, gdTr2.CurrentCell.RowNumber)
                     tmpgd = gdTr2
                     DelData(tmpDt, tmpIdx, tmpgd) '関数内で参照渡しされて呼び出し元のtmpが書き換えられる
                     setInfoStructure(tmpDt)
@@ -850,6 +850,13 @@ Public Class FrmNeedS
         tmpDt.Rows.RemoveAt(tmpRow)
         tmpdg.SetDataBinding(tmpDt.DefaultView, "")
     End Sub
+
+    Private Function viewToTableRow(ByVal dt As DataTable, ByVal viewRow As Integer) As Integer
+        If dt Is Nothing OrElse viewRow < 0 OrElse viewRow >= dt.DefaultView.Count Then
+            Return viewRow
+        End If
+        Return dt.Rows.IndexOf(dt.DefaultView(viewRow).Row)
+    End Function
 
     Private Sub gd1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gd1.Click
         delShape = "SQ"
