@@ -99,6 +99,7 @@ Partial Public Class FrmReport
 
             SetPwDetail = False
             MsgBoxErr("各階の壁耐力の算出時にエラーが発生しました。エラー詳細：" & ex.Message)
+            Exit Function
 
         End Try
 
@@ -180,6 +181,7 @@ Exit_SetPwDetail:
 
             SetPeDetail = False
             MsgBoxErr("各階の柱耐力の算出時にエラーが発生しました。エラー詳細：" & ex.Message)
+            Exit Function
 
         End Try
 
