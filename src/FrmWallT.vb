@@ -391,11 +391,13 @@ Public Class FrmWallT
             '角度の計算
             Sita = CSng(Math.Atan2(Ye - Ys, Xe - Xs))
             Sita = CSng(180 / Math.PI * Sita)
-            ' Angles from 44 to 46 are snapped to exactly 45 (and -46 to -44 to -45). The range
+            ' Angles within 1 degree of ±45 or ±135 are snapped to exactly that value. The range
             ' test below keeps both components only at exactly ±45 or ±135, so a nearly diagonal
             ' wall still gets an X and a Y part.
             If Sita >= 44 And Sita <= 46 Then Sita = 45
             If Sita >= -46 And Sita <= -44 Then Sita = -45
+            If Sita >= 134 And Sita <= 136 Then Sita = 135
+            If Sita >= -136 And Sita <= -134 Then Sita = -135
 
             ' Both components are placed at the wall's midpoint. Example: (0,0) to (2,1) puts them
             ' at (1, 0.5).
@@ -430,7 +432,10 @@ Public Class FrmWallT
                 drNew = dt.NewRow()
 
                 '壁No.表示
-                nNo = dg.VisibleRowCount + 1 + 300
+                nNo = 301
+                For Each r As DataRow In dt.Rows
+                    If Val(r("Nno")) >= nNo Then nNo = CInt(Val(r("Nno"))) + 1
+                Next
 
                 txt_n.Text = CStr(nNo)
 
@@ -890,7 +895,7 @@ Public Class FrmWallT
                     If gdN1.VisibleRowCount > 0 Then intRow = gdN1.CurrentCell.RowNumber
                     If SetDataToGd_N(Wdt_N1, gdN1, LoadType, txtNno, intRow) = 1 Then
                         If LoadType = "new" Then   '新規追加なら選択行変更
-                            intRow = gdN1.VisibleRowCount - 1
+                            intRow = Wdt_N1.Rows.Count - 1
                             gdN1.CurrentRowIndex = intRow
                             gdN1.Select(intRow)
                             Dim wr As DataRow = Wdt_N1.Rows(intRow)
@@ -924,7 +929,7 @@ Public Class FrmWallT
                     If gdN2.VisibleRowCount > 0 Then intRow = gdN2.CurrentCell.RowNumber
                     If SetDataToGd_N(Wdt_N2, gdN2, LoadType, txtNno2, intRow) = 1 Then
                         If LoadType = "new" Then   '新規追加なら選択行変更
-                            intRow = gdN2.VisibleRowCount - 1
+                            intRow = Wdt_N2.Rows.Count - 1
                             gdN2.CurrentRowIndex = intRow
                             gdN2.Select(intRow)
                             '2016.08.04
@@ -1103,6 +1108,7 @@ Public Class FrmWallT
 
         ' The number and component lengths are read before the row is deleted, because DelData
         ' removes it. Only components with a length above 0 are looked up and deleted.
+        If Wdt_N1.Rows.Count = 0 Then Exit Sub
         tmpRow = gdN1.CurrentCell.RowNumber
         Dim dr As DataRow = Wdt_N1.Rows(tmpRow)
 
@@ -1288,11 +1294,13 @@ Public Class FrmWallT
             txtYe2.Text = CStr(Wdt_N2.Rows(tmpRow)(4))
             cmbEntry2.Text = "更　新"
 
-            ' Each Add button is enabled only while its component row does not yet exist.
-            Dim blnRet As Boolean = checkNaname_dat(CInt(Val(txtNno2.Text) + 200), Wdt_X2)
+            ' Each Add button is enabled only while its component has a length and its row does
+            ' not yet exist.
+            Dim dr As DataRow = Wdt_N2.Rows(tmpRow)
+            Dim blnRet As Boolean = Val(dr("X_Wlen")) <> 0 AndAlso checkNaname_dat(CInt(Val(txtNno2.Text) + 200), Wdt_X2)
             cmbAddX2.Enabled = blnRet
             lblN_X2.Enabled = blnRet
-            blnRet = checkNaname_dat(CInt(Val(txtNno2.Text) + 300), Wdt_Y2)
+            blnRet = Val(dr("Y_Wlen")) <> 0 AndAlso checkNaname_dat(CInt(Val(txtNno2.Text) + 300), Wdt_Y2)
             cmbAddY2.Enabled = blnRet
             lblN_Y2.Enabled = blnRet
         End If
@@ -1310,6 +1318,7 @@ Public Class FrmWallT
         Dim nRow As Integer
         Dim dt As DataTable
 
+        If Wdt_N2.Rows.Count = 0 Then Exit Sub
         tmpRow = gdN2.CurrentCell.RowNumber
         Dim dr As DataRow = Wdt_N2.Rows(tmpRow)
 
