@@ -98,7 +98,7 @@ Module M_Calc
 
         QrmS03(0, 0) = 0.64
         QrmS03(0, 1) = 0
-        QrmS03(0, 2) = 1
+        QrmS03(0, 2) = 0
 
         QrmS03(1, 0) = 1.41
         QrmS03(1, 1) = 0.78
