@@ -57,6 +57,7 @@ Partial Module M_Common
             End If
 
             oXls.DisplayAlerts = True
+            preViewDrawData = True
 
         Catch ex As Exception
             C_Trace.LogOut("ER", targetFileName + " 出力時にエラーが発生しました。詳細：" + ex.Message + vbCrLf + "ファイルを開いている場合は閉じてからやり直してください。", True)
@@ -72,7 +73,7 @@ Partial Module M_Common
 
         End Try
 
-        Return True
+        Return preViewDrawData
 
     End Function
 
