@@ -286,7 +286,7 @@ Partial Module M_Common
             Return "ERR"
         Finally
             If FinishProcesses(XLapp, XLbook, XLsheet) = False Then
-                printExcelFile = "ERR"
+                tOutputFile = "ERR"
             End If
             System.Windows.Forms.Cursor.Current = Cursors.Default
         End Try
