@@ -47,11 +47,11 @@ Partial Module M_Common
                 ' The total goes in row 30, the row just under the cleared block of rows 5 to 29.
                 setDatatoCell(xlSheet, 30, 8, CStr(needTINFO.S1_ex), False)
 
-                ' The clear for this block sits inside the check, so when flTRSINFO_1 is Nothing
-                ' the old stairwell cells are left untouched.
+                ' The clear for this block sits before the check, so the old stairwell cells are
+                ' removed even when flTRSINFO_1 is Nothing.
+                '吹抜部の検討---不要ラインを削除する
+                clearOldCells(xlSheet, 5, 45, 15, 53)
                 If Not flTRSINFO_1 Is Nothing Then
-                    '吹抜部の検討---不要ラインを削除する
-                    clearOldCells(xlSheet, 5, 45, 15, 53)
                     iRow = 5
                     iCol = 45
                     For iY = iRow To iRow + flTRSINFO_1.Length - 1
@@ -282,6 +282,7 @@ Partial Module M_Common
                 setDatatoCell(xlSheet, iY, iCol + 16, CStr(dRow("pwi")), False)
                 setDatatoCell(xlSheet, iY, 73, CStr(dRow("jikuCode2")), False)
                 setDatatoCell(xlSheet, iY, 74, CStr(dRow("JikuVal2")), False)
+                setDatatoCell(xlSheet, iY, 75, CStr(dRow("KanaRate2")), False)
 
                 setDatatoCell(xlSheet, iY, 77, CStr(dRow("Wtype")), False)
                 setDatatoCell(xlSheet, iY, 78, CStr(dRow("Ktype")), False)
