@@ -479,9 +479,9 @@ birthday:
             If tINFO.FlCnt <> 1 Then GoTo reFlag
             '2階の壁情報をデータセットに取込む
             Wds_X2 = New DataSet("X2")
-            Wdt_X2 = Wds_X1.Tables.Add("X2")
+            Wdt_X2 = Wds_X2.Tables.Add("X2")
             Wds_Y2 = New DataSet("Y2")
-            Wdt_Y2 = Wds_Y1.Tables.Add("Y2")
+            Wdt_Y2 = Wds_Y2.Tables.Add("Y2")
             Wds_N2 = New DataSet("N2")
             Wdt_N2 = Wds_N2.Tables.Add("N2")
             Call setKabeDetail(Wdt_X2, 211, xlSheet) 'X方向壁　各2階X方向211行目から始まるデータの1行目から9行目まで、1段ずつ
