@@ -377,11 +377,11 @@ Partial Module M_Common
                 Cds_X2 =
                     New DataSet("X2")                                                                         '　図心×X耐力用
                 Cdt_X2 =
-                    Cds_X1.Tables.Add("X2")
+                    Cds_X2.Tables.Add("X2")
                 Cds_Y2 =
                     New DataSet("Y2")                                                                         '図心×Y耐力用
                 Cdt_Y2 =
-                    Cds_Y1.Tables.Add("Y2")
+                    Cds_Y2.Tables.Add("Y2")
                 setHashiraDetail(Cdt_X2, 211, xlSheet)                                                                          '211行目から
                 setHashiraDetail(Cdt_Y2, 314, xlSheet)                                                                          '314行目から
             End If
