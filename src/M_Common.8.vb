@@ -168,7 +168,10 @@ Partial Module M_Common
 
             xlRange = xlSheet.Cells
 
-            retStr = xlRange(rowNum, colNum).Value
+            Dim xlCell As Excel.Range = xlRange(rowNum, colNum)
+            retStr = xlCell.Value
+            Call MRComObject_Range(xlCell)
+            Call MRComObject_Range(xlRange)
             If retStr Is Nothing Then retStr = ""
             If retStr = "" And Len(initVal) > 0 Then retStr = initVal
 
@@ -246,7 +249,7 @@ Partial Module M_Common
             dt.Columns.Add("ValueMember", GetType(Integer))
 
             ' With no items, only MappingName is changed and no column is added. Exceptions in
-            ' this method are discarded.
+            ' this method are logged.
             If item.Length = 0 Then
                 Return
             End If
@@ -262,6 +265,7 @@ Partial Module M_Common
             dgts.GridColumnStyles.Add(dgcb)
 
         Catch ex As Exception
+            C_Trace.LogOut("ER", "DataGridのコンボボックス列定義時にエラーが発生しました。詳細：" & ex.Message & vbCrLf, True)
         End Try
     End Sub
     '------------------------------------------------------------------------------------------------------------
@@ -475,7 +479,7 @@ Partial Module M_Common
 
 
         Try
-            xlRange = sheet.Columns(R1ToA1(0, st, 0, en))
+            xlRange = sheet.Columns(R1ToA1(0, st, 0, en, 1))
             xlRange.Group()
             Call MRComObject_Range(xlRange)
             ' Outline belongs to the whole sheet, so closeFlag is applied as the column level to
@@ -645,6 +649,7 @@ Partial Module M_Common
 
             Catch ex As Exception
                 C_Trace.LogOut("ER", targetFileName & " 出力時にエラーが発生しました。詳細：" & ex.Message & vbCrLf & "ファイルを開いている場合は閉じてからやり直してください。", True)
+                Return False
             Finally
 
                 ' This runs whether the open and save succeeded or failed.
