@@ -314,10 +314,9 @@ Partial Module M_Common
 
             '第2ブロック分を描画
             If tINFO.FlCnt = 0 Then
-                ' Exit Function leaves the return value at its default, False, so callers get
-                ' False when FlCnt is 0. By this point the second block's axes and beam rectangles
-                ' are already drawn; only its walls are skipped.
-                Exit Function
+                ' Callers get True when FlCnt is 0. By this point the second block's axes and
+                ' beam rectangles are already drawn; only its walls are skipped.
+                Return True
             End If
             '//橋梁部分を描画（第２ブロック）X
             Wdt_TMP = Nothing
