@@ -137,8 +137,8 @@ Public Class SfrmOrgWallSet
                 dr.Item("category") = cntCategory(wallListOrg(i).category)
                 SBdt.Rows.Add(dr)
             Next
-            ' With no append row, grid row numbers match SBdt row indexes, which the edit and
-            ' delete paths rely on.
+            ' With no append row, every grid row number maps to a row of SBdt.DefaultView, which
+            ' the edit and delete paths rely on.
             SBdt.DefaultView.AllowNew = False
             gdBuzai.SetDataBinding(SBdt.DefaultView, "")
         Catch ex As Exception
@@ -192,8 +192,11 @@ Public Class SfrmOrgWallSet
                     gdBuzai.SetDataBinding(SBdt.DefaultView, "")
                 Else   ' 編集の場合
 
-                    ' The current grid row number indexes both SBdt and wallListOrg.
-                    Dim rowNoNew As Integer = gdBuzai.CurrentCell.RowNumber
+                    ' The slot that holds this code indexes both SBdt and wallListOrg.
+                    Dim rowNoNew As Integer = 0
+                    Do While wallListOrg(rowNoNew).code <> UCase(txtCode.Text)
+                        rowNoNew = rowNoNew + 1
+                    Loop
                     buzaiRow = SBdt.Rows(rowNoNew)
 
                     'gridに部材反映
@@ -294,6 +297,10 @@ Public Class SfrmOrgWallSet
                 MsgBoxErr("名前は必須です")
                 .txtName.Focus()
                 Return False
+            ElseIf InStr(.txtName.Text, ",") > 0 OrElse InStr(.txtName.Text, "=") > 0 Then
+                MsgBoxErr("名前に「,」「=」は使用できません")
+                .txtName.Focus()
+                Return False
             ElseIf Trim(.txtKijun.Text) = "" Then
                 MsgBoxErr("基準耐力は必須です")
                 .txtKijun.Focus()
@@ -301,6 +308,10 @@ Public Class SfrmOrgWallSet
             ElseIf Not IsNumeric(.txtKijun.Text) Then
                 MsgBoxErr("基準耐力数値のみです")
                 .txtKijun.Focus()
+                Return False
+            ElseIf .cmbCategory.SelectedIndex < 0 Then
+                MsgBoxErr("カテゴリは必須です")
+                .cmbCategory.Focus()
                 Return False
             End If
         End With
@@ -324,7 +335,7 @@ Public Class SfrmOrgWallSet
     Private Sub gdBuzai_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdBuzai.DoubleClick
         ' CurrentCell is read only when the grid has rows.
         If SBdt.Rows.Count = 0 Then Exit Sub
-        Dim rowNo As Integer = gdBuzai.CurrentCell.RowNumber
+        Dim rowNo As Integer = SBdt.Rows.IndexOf(SBdt.DefaultView(gdBuzai.CurrentCell.RowNumber).Row)
         Me.txtCode.Text = CStr(SBdt.Rows(rowNo).Item(0))
         Me.txtName.Text = CStr(SBdt.Rows(rowNo).Item(1))
         Me.txtKijun.Text = CStr(SBdt.Rows(rowNo).Item(2))
@@ -346,7 +357,7 @@ Public Class SfrmOrgWallSet
     '-------------------------------------------
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         If SBdt.Rows.Count = 0 Then Exit Sub
-        Dim rowNo As Integer = gdBuzai.CurrentCell.RowNumber
+        Dim rowNo As Integer = SBdt.Rows.IndexOf(SBdt.DefaultView(gdBuzai.CurrentCell.RowNumber).Row)
         If MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q") = DialogResult.No Then
             Exit Sub
         End If
