@@ -60,7 +60,7 @@ Public Class SfrmTrSInput
             ' √(6·2·3·1) = 6.
             Dim as1 As Decimal = (r + l + k) / 2
             'ヘロンの公式　S = RT( s (s - a) (s - l) (s - k) )
-            Dim nr As Decimal = Math.Sqrt(as1 * (as1 - r) * (as1 - l) * (as1 - k))
+            Dim nr As Decimal = Math.Sqrt(Math.Max(0D, as1 * (as1 - r) * (as1 - l) * (as1 - k)))
             tmpFrm.datVal_Tr(9) = M_Calc.ketaMake(nr.ToString, 3)
 
             Call tmpFrm.setFromDetail(LoadType, "TR")
