@@ -596,9 +596,9 @@ Public Class FrmNeedS
             lenS = (lenA + lenB + lenC) / 2
             ' Heron's formula on the three side lengths la, lb, lc; the x/y corner values are read
             ' but play no part in the area. Sides 3, 4, 5 give s = 6 and sqrt(6 × 3 × 2 × 1) = 6.
-            ' Sides that cannot close a triangle make the product negative, Math.Sqrt returns NaN,
-            ' and NaN cannot be converted to Decimal.
-            retDat = retDat + Math.Sqrt(lenS * (lenS - lenA) * (lenS - lenB) * (lenS - lenC))
+            ' Sides that cannot close a triangle, such as the rounded sides of three points on a
+            ' line, make the product negative; such a triangle counts with area 0.
+            retDat = retDat + Math.Sqrt(Math.Max(0D, lenS * (lenS - lenA) * (lenS - lenB) * (lenS - lenC)))
 
         Next
         getValS_TR = retDat

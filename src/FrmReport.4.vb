@@ -353,11 +353,10 @@ Exit_SetPeDetail:
                     Len3 = tDr("lc")
 
                     ' Heron's formula: s is half the perimeter and h is the triangle's area, not a
-                    ' height. Sides 3, 4, 5 give s = 6 and h = √(6·3·2·1) = 6. If the side lengths
-                    ' cannot form a triangle, Sqrt returns NaN, converting it to Decimal throws,
-                    ' and the Catch ends the whole method.
+                    ' height. Sides 3, 4, 5 give s = 6 and h = √(6·3·2·1) = 6. Side lengths that
+                    ' cannot form a triangle give area 0.
                     s = (Len1 + Len2 + Len3) / 2
-                    h = Math.Sqrt(s * (s - Len1) * (s - Len2) * (s - Len3))
+                    h = Math.Sqrt(Math.Max(0D, s * (s - Len1) * (s - Len2) * (s - Len3)))
 
                     ' The centroid is the mean of the three vertices. Triangle (0,0),(3,0),(0,4)
                     ' has area 6, so it adds 6·1 = 6 to xi. xi and yi still hold the rectangle
@@ -394,7 +393,7 @@ Exit_SetPeDetail:
                     Len3 = tDr("lc")
 
                     s = (Len1 + Len2 + Len3) / 2
-                    h = Math.Sqrt(s * (s - Len1) * (s - Len2) * (s - Len3))
+                    h = Math.Sqrt(Math.Max(0D, s * (s - Len1) * (s - Len2) * (s - Len3)))
 
                     xi = xi + h * ((x1 + x2 + x3) / 3)
                     yi = yi + h * ((y1 + y2 + y3) / 3)

@@ -405,11 +405,9 @@ birthday:
 
                     ' Heron's formula gives the triangle area from its three sides. For sides 3, 4
                     ' and 5, s = 6 and the area is √(6·3·2·1) = 6. Math.Sqrt works in Double, so
-                    ' the product is converted and the root converted back to Decimal. If the
-                    ' sides cannot form a triangle, the root is NaN and CDec throws. That
-                    ' exception is logged below, and the floor's triangles and their total are
-                    ' then not stored.
-                    Dim ms As Decimal = CDec(Math.Sqrt(s * (s - a) * (s - b) * (s - c)))
+                    ' the product is converted and the root converted back to Decimal. Sides
+                    ' that cannot form a triangle give area 0.
+                    Dim ms As Decimal = CDec(Math.Sqrt(Math.Max(0D, s * (s - a) * (s - b) * (s - c))))
                     r_sMS += ms  '面積
 
                     Dim myRow As DataRow

@@ -371,10 +371,8 @@ Partial Module M_Common
                     uu = (txtB + txtHA + txtH0) / 2
                     ' Heron's formula gives the triangle area from the three frame lengths, with
                     ' uu as half the perimeter. For example, B=3, HA=4 and H0=5 give uu=6 and
-                    ' s=√(6·3·2·1)=6. If the lengths cannot form a triangle, the product is
-                    ' negative and Math.Sqrt returns NaN. Storing NaN in the Decimal s throws, so
-                    ' the Catch logs the error and returns False.
-                    s = Math.Sqrt(uu * (uu - txtB) * (uu - txtHA) * (uu - txtH0))
+                    ' s=√(6·3·2·1)=6. Lengths that cannot form a triangle give area 0.
+                    s = Math.Sqrt(Math.Max(0D, uu * (uu - txtB) * (uu - txtHA) * (uu - txtH0)))
 
                     Call setDatatoCell(xlSheet, j, 2, flTRSINFO_1(i).la, False)    '幅B
                     Call setDatatoCell(xlSheet, j, 4, flTRSINFO_1(i).lb, False)       '構面ＨA
@@ -459,9 +457,8 @@ Partial Module M_Common
                             txtHA = flTRSINFO_2(i).lb        '構面高さHＡの取得
                             txtH0 = flTRSINFO_2(i).lc       '構面高さH0の取得
                             uu = (txtB + txtHA + txtH0) / 2
-                            ' Same Heron area as the first-floor loop. Lengths that cannot form a
-                            ' triangle end the whole output through the Catch.
-                            s = Math.Sqrt(uu * (uu - txtB) * (uu - txtHA) * (uu - txtH0))
+                            ' Same Heron area as the first-floor loop.
+                            s = Math.Sqrt(Math.Max(0D, uu * (uu - txtB) * (uu - txtHA) * (uu - txtH0)))
 
                             Call setDatatoCell(xlSheet, j, 19, flTRSINFO_2(i).la, False)    '幅B
                             Call setDatatoCell(xlSheet, j, 21, flTRSINFO_2(i).lb, False)       '構面ＨA

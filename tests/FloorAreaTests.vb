@@ -106,6 +106,25 @@ Public Class FloorAreaTests
     End Sub
 
     <Fact>
+    Public Sub ThreePointsOnALineAddATriangleOfNoArea()
+        Dim menu = OpenMenu(0, "20")
+        Dim s1 As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkTr)
+                                         s1 = f.txtS1.Text
+                                         f.btnSave.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Triangle("0", "0", "1", "1", "3", "3"))
+        menu.Close()
+        Assert.Empty(Messages.Where(Function(m) m.StartsWith("UNEXPECTED")))
+        Assert.Equal("20.000", s1)
+        Assert.Equal("0.000", STRdt01.Rows(0)(9))
+        Assert.Equal(20D, needTINFO.S1)
+    End Sub
+
+    <Fact>
     Public Sub SecondRowIsEditedOnTheFirstVisit()
         Dim menu = OpenMenu(1, "20")
         Dim editA, s1 As String
