@@ -150,9 +150,8 @@ Public Class FrmCT
         If loadType = "new" Then
             dRow = dt.NewRow
         Else
-            ' The grid row number is used as the table row index, which holds only while the
-            ' default view has no sort or filter.
-            dRow = dt.Rows(tmpRow)
+            ' The grid row number is mapped through the default view, which a header click sorts.
+            dRow = dt.Rows(viewToTableRow(dt, tmpRow))
         End If
 
         dRow("Cno") = datVal(0)
@@ -286,6 +285,7 @@ Public Class FrmCT
             If tmpDt.Rows.Count = 0 Then
                 Exit Sub
             End If
+            tmpRow = viewToTableRow(tmpDt, tmpRow)
 
             Dim FrmCD As New FrmCDetail
 
@@ -351,7 +351,7 @@ Public Class FrmCT
 
         ' RemoveAt drops the row outright, so no row is left in the Deleted state and the row
         ' indexes stay in step with the grid.
-        tmpDt.Rows.RemoveAt(tmpRow)
+        tmpDt.Rows.RemoveAt(viewToTableRow(tmpDt, tmpRow))
 
         tmpdg.SetDataBinding(tmpDt.DefaultView, "")
 

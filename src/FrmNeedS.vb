@@ -851,13 +851,6 @@ Public Class FrmNeedS
         tmpdg.SetDataBinding(tmpDt.DefaultView, "")
     End Sub
 
-    Private Function viewToTableRow(ByVal dt As DataTable, ByVal viewRow As Integer) As Integer
-        If dt Is Nothing OrElse viewRow < 0 OrElse viewRow >= dt.DefaultView.Count Then
-            Return viewRow
-        End If
-        Return dt.Rows.IndexOf(dt.DefaultView(viewRow).Row)
-    End Function
-
     Private Sub gd1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles gd1.Click
         delShape = "SQ"
     End Sub

@@ -284,10 +284,9 @@ Public Class FrmWallT
             If loadType = "new" Then
                 drNew = dt.NewRow()
             Else
-                ' On an update the grid row number is used as the index into dt.Rows. This holds
-                ' only while the table's row order matches what the grid shows; btnSort keeps it
-                ' so by rebuilding the table in sorted order.
-                drNew = dt.Rows(tmpRow)
+                ' On an update the grid row number is mapped through the default view, which a
+                ' header click sorts; btnSort instead rebuilds the table in sorted order.
+                drNew = dt.Rows(viewToTableRow(dt, tmpRow))
             End If
 
             drNew("Wname") = datVal(0)   '壁No
@@ -649,7 +648,7 @@ Public Class FrmWallT
             tmpFrm.tmpFrm = Me 'FrmWallTより呼び出し
 
             tmpFrm.setLoadType("exist", tmpDt, Nothing)
-            Dim ldr As DataRow = tmpDt.Rows(tmpRow)
+            Dim ldr As DataRow = tmpDt.Rows(viewToTableRow(tmpDt, tmpRow))
 
             '基礎の設定
             If InStr(tmpDt.TableName, "2") > 0 Then
@@ -1459,7 +1458,7 @@ Public Class FrmWallT
 
         End Select
 
-        Call DelData(tmpDt, tmpRow, tmpGrid)
+        Call DelData(tmpDt, viewToTableRow(tmpDt, tmpRow), tmpGrid)
 
     End Sub
 

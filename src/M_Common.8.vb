@@ -269,6 +269,15 @@ Partial Module M_Common
         End Try
     End Sub
     '------------------------------------------------------------------------------------------------------------
+    'DataGridの行番号（並べ替え後の表示順）を DataTable の行番号に変換する
+    '------------------------------------------------------------------------------------------------------------
+    Public Function viewToTableRow(ByVal dt As DataTable, ByVal viewRow As Integer) As Integer
+        If dt Is Nothing OrElse viewRow < 0 OrElse viewRow >= dt.DefaultView.Count Then
+            Return viewRow
+        End If
+        Return dt.Rows.IndexOf(dt.DefaultView(viewRow).Row)
+    End Function
+    '------------------------------------------------------------------------------------------------------------
     'COM  OBJECT (Excel.Range) の開放処理
     'objCom   COM  OBJECT
     '------------------------------------------------------------------------------------------------------------

@@ -335,7 +335,7 @@ Public Class SfrmOrgWallSet
     Private Sub gdBuzai_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles gdBuzai.DoubleClick
         ' CurrentCell is read only when the grid has rows.
         If SBdt.Rows.Count = 0 Then Exit Sub
-        Dim rowNo As Integer = SBdt.Rows.IndexOf(SBdt.DefaultView(gdBuzai.CurrentCell.RowNumber).Row)
+        Dim rowNo As Integer = viewToTableRow(SBdt, gdBuzai.CurrentCell.RowNumber)
         Me.txtCode.Text = CStr(SBdt.Rows(rowNo).Item(0))
         Me.txtName.Text = CStr(SBdt.Rows(rowNo).Item(1))
         Me.txtKijun.Text = CStr(SBdt.Rows(rowNo).Item(2))
@@ -357,7 +357,7 @@ Public Class SfrmOrgWallSet
     '-------------------------------------------
     Private Sub btnDel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDel.Click
         If SBdt.Rows.Count = 0 Then Exit Sub
-        Dim rowNo As Integer = SBdt.Rows.IndexOf(SBdt.DefaultView(gdBuzai.CurrentCell.RowNumber).Row)
+        Dim rowNo As Integer = viewToTableRow(SBdt, gdBuzai.CurrentCell.RowNumber)
         If MsgBoxYN("選択されているデータを削除します。よろしいですか？", "Q") = DialogResult.No Then
             Exit Sub
         End If

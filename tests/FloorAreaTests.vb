@@ -153,6 +153,27 @@ Public Class FloorAreaTests
     End Sub
 
     <Fact>
+    Public Sub AfterAHeaderSortTheChosenRowIsDeleted()
+        Dim menu = OpenMenu(0, "20")
+        Dim s1 As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkSq)
+                                         ' What a click on the 「a」 header does: the grid's view is sorted, 2×3 first.
+                                         Sdt01.DefaultView.Sort = "a"
+                                         f.gd1.CurrentRowIndex = 0
+                                         Raise(f.gd1, "OnClick")
+                                         f.btnDelete.PerformClick()
+                                         s1 = f.txtS1.Text
+                                         f.btnClose.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Square("4", "0", "2", "3"), Answer(DialogResult.Yes))
+        menu.Close()
+        Assert.Equal("20.000", s1)
+    End Sub
+
+    <Fact>
     Public Sub InputDialogsRefuseMissingCoordinates()
         Dim menu = OpenMenu(1, "20")
         Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
