@@ -287,6 +287,7 @@ Partial Module M_Common
             End If
 
             xlapp.DisplayAlerts = True    'Excelの警告メッセージ表示を許可
+            saveExcelFile = True
 
         Catch ex As Exception
             C_Trace.LogOut("ER", targetFileName & " 出力時にエラーが発生しました。詳細：" & ex.Message & vbCrLf & "ファイルを開いている場合は閉じてからやり直してください。", True)
@@ -301,7 +302,7 @@ Partial Module M_Common
 
         ' The saved flag is set only when the write and save steps did not throw.
         excelSaveFL = True
-        Return True
+        Return saveExcelFile
 
     End Function
 
