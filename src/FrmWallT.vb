@@ -735,6 +735,14 @@ Public Class FrmWallT
 
             tmpdg.SetDataBinding(tmpDt.DefaultView, "")
 
+            'PWi,Qeを所定のテキストボックスに転記
+            Dim txtPwi As TextBox = Nothing, txtQe As TextBox = Nothing
+            If tmpdg Is gdX1 Then txtPwi = txtPwiX1 : txtQe = txtQeX1
+            If tmpdg Is gdY1 Then txtPwi = txtPwiY1 : txtQe = txtQeY1
+            If tmpdg Is gdX2 Then txtPwi = txtPwiX2 : txtQe = txtQeX2
+            If tmpdg Is gdY2 Then txtPwi = txtPwiY2 : txtQe = txtQeY2
+            If txtPwi IsNot Nothing Then txtPwi.Text = GetPwQe(tmpDt, tmpdg, 0) : txtQe.Text = GetPwQe(tmpDt, tmpdg, 1)
+
         Catch ex As System.Exception
             DelData = False
             Exit Function

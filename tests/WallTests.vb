@@ -151,16 +151,20 @@ Public Class WallTests
     Public Sub DeleteAsksOnceAndKeepsTheWallOnNo()
         SetUpHouse()
         Dim counts As New List(Of Integer)
+        Dim pw As New List(Of String)
         OnWallScreen(Sub(f)
                          f.btnDetail.PerformClick()
                          f.btnDel.PerformClick()
                          counts.Add(Wdt_X1.Rows.Count)
+                         pw.Add(f.txtPwiX1.Text)
                          f.btnDel.PerformClick()
                          counts.Add(Wdt_X1.Rows.Count)
+                         pw.Add(f.txtPwiX1.Text)
                      End Sub,
                      Detail("0", "0", "2", wall1:="G301"),
                      Answer(DialogResult.No), Answer(DialogResult.Yes))
         Assert.Equal({1, 0}, counts)
+        Assert.Equal({"10.40", "0.00"}, pw)
         Assert.Equal(2, Messages.Count)
     End Sub
 
