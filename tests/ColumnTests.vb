@@ -13,6 +13,7 @@ Public Class ColumnTests
         Dim menu As New FrmMenuMain
         menu.Show()
         Dim totals As New List(Of String)
+        Dim buttonsShown As Boolean
 
         Ui.Run(Sub() menu.btnGHashira.PerformClick(),
                OnDialog(Of FrmCT)(Sub(f)
@@ -23,6 +24,8 @@ Public Class ColumnTests
                                       totals.Add(f.txtPeiX1.Text)
                                       f.gdX1.CurrentRowIndex = 1
                                       f.btnDel.PerformClick()
+                                      totals.Add(f.txtPeiX1.Text)
+                                      buttonsShown = f.ClientRectangle.Contains(f.btnSave.Bounds) AndAlso f.ClientRectangle.Contains(f.btnDel.Bounds)
                                       f.btnSave.PerformClick()
                                   End Sub),
                OnDialog(Of FrmCDetail)(Sub(d) Enter(d, "C1", "120", "2", "1.0", 0)),
@@ -37,7 +40,8 @@ Public Class ColumnTests
         menu.Close()
 
         ' 0.39 = cTai1(2, 1), 2.98 = ckTai2(4, 2), 0.93 = cTai1(5, 3)
-        Assert.Equal({"3.37", "3.91"}, totals)
+        Assert.Equal({"3.37", "3.91", "0.93"}, totals)
+        Assert.True(buttonsShown)
         Assert.Equal(1, Cdt_X1.Rows.Count)
         Assert.Equal({"C1", "1.00", "2.00", "180", "4", "1.0", "0.93", "垂れ壁"}, Cdt_X1.Rows(0).ItemArray.Cast(Of String))
     End Sub
