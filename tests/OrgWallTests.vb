@@ -67,18 +67,34 @@ Public Class OrgWallTests
     End Sub
 
     <Fact>
-    Public Sub MembersWithoutCodeWithAFixedCodeOrANonNumericStrengthAreRefused()
+    Public Sub SavingAKnownCodeEditsThatMemberWhicheverRowIsCurrent()
+        Dim menu = StartWithoutMembers()
+        OnMembers(menu, Sub(f)
+                            Fill(f, "A001", "独自壁A", "2.5", 2)
+                            Fill(f, "A002", "独自壁B", "1.2", 3)
+                            f.gdBuzai.CurrentRowIndex = 1
+                            Fill(f, "A001", "独自壁C", "3.0", 2)
+                        End Sub, Answer(DialogResult.Yes), Answer(DialogResult.Yes), Answer(DialogResult.Yes))
+        menu.Close()
+        Assert.Equal({"CODE=A001,KIJUNT=3,NM=独自壁C,CATEGORY=2", "CODE=A002,KIJUNT=1.2,NM=独自壁B,CATEGORY=3"},
+                     System.IO.File.ReadAllLines(DRADETIX_BuzaiFile))
+    End Sub
+
+    <Fact>
+    Public Sub MembersWithoutCodeWithAFixedCodeANonNumericStrengthOrNoCategoryAreRefused()
         Dim menu = StartWithoutMembers()
         OnMembers(menu, Sub(f)
                             Fill(f, "", "独自壁", "2.5", 2)
                             Fill(f, "G100", "独自壁", "2.5", 2)
                             Fill(f, "A001", "独自壁", "2.5kN", 2)
+                            Fill(f, "A001", "独自壁", "2.5", -1)
                         End Sub,
+                  Answer(DialogResult.Yes), Answer(DialogResult.OK),
                   Answer(DialogResult.Yes), Answer(DialogResult.OK),
                   Answer(DialogResult.Yes), Answer(DialogResult.OK),
                   Answer(DialogResult.Yes), Answer(DialogResult.OK))
         menu.Close()
-        Assert.Equal({"コードは必須です", "G*** は既に登録済のコードです。他のコードをセットして下さい", "基準耐力数値のみです"},
+        Assert.Equal({"コードは必須です", "G*** は既に登録済のコードです。他のコードをセットして下さい", "基準耐力数値のみです", "カテゴリは必須です"},
                      Messages.Where(Function(m) Not m.StartsWith("部材情報を保存")))
         Assert.False(System.IO.File.Exists(DRADETIX_BuzaiFile))
         Assert.Equal("G100", getWallListGData("G100").code)
