@@ -195,6 +195,28 @@ Public Class WallTests
     End Sub
 
     <Fact>
+    Public Sub ADiagonalAddedAfterADeleteGetsANewNumber()
+        SetUpHouse()
+        Dim numbers As String = ""
+        OnWallScreen(Sub(f)
+                         f.TabC.SelectedIndex = 4
+                         For Each ye In {"9", "8", "10"}
+                             If ye = "10" Then
+                                 f.gdN1.CurrentRowIndex = 0
+                                 PickRow(f.gdN1)
+                                 f.btnDel_N.PerformClick()
+                             End If
+                             f.txtXs.Text = "0" : f.txtYs.Text = "7" : f.txtXe.Text = "2" : f.txtYe.Text = ye
+                             f.cmbEntry.PerformClick()
+                         Next
+                         numbers = String.Join(" ", Wdt_N1.Rows.Cast(Of DataRow).Select(Function(r) r("Nno")))
+                     End Sub,
+                     Member(brace:=True), Answer(DialogResult.OK), Member(brace:=True), Answer(DialogResult.OK),
+                     Answer(DialogResult.Yes), Answer(DialogResult.OK), Member(brace:=True), Answer(DialogResult.OK))
+        Assert.Equal("302 303", numbers)
+    End Sub
+
+    <Fact>
     Public Sub DiagonalWallOf07IsABoardNotABraceAnd12IsABrace()
         SetUpHouse()
         Dim counts As New List(Of Integer)
