@@ -232,8 +232,7 @@ Public Class StartParent
                     iAns = MsgBoxYN("現在表示中のデータをExcelに保存しますか？", "Q")
                     If iAns = MsgBoxResult.Yes Then
                         '現在表示中のデータをExcelファイルに更新します
-                        saveExcelFile()
-                        MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
+                        If saveExcelFile() Then MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
                     End If
                 End If
 
@@ -253,8 +252,7 @@ Public Class StartParent
                     iAns = MsgBoxYN("現在表示中のデータをExcelに保存しますか？", "Q")
                     If iAns = MsgBoxResult.Yes Then
                         '現在表示中のデータをExcelファイルに更新します
-                        saveExcelFile()
-                        MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
+                        If saveExcelFile() Then MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
                     End If
                 End If
 
@@ -285,7 +283,7 @@ Public Class StartParent
                     Exit Sub
                 End If
                 'Excelファイルを更新します
-                saveExcelFile()
+                If Not saveExcelFile() Then Exit Sub
                 MsgBoxYN(targetFileName + "にデータを保存しました。", "INFO")
                 'Saveファイルかどうかのフラグセット
                 excelSaveFL = True
