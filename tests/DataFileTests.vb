@@ -51,6 +51,20 @@ Public Class DataFileTests
         Assert.Equal("残る邸", tINFO.Name)
     End Sub
     <Fact>
+    Public Sub AFailedSaveFromTheMenuLeavesTheDataUnsaved()
+        Dim file = NewBuilding("消えた邸", 0)
+        IO.File.Delete(file)
+        targetFileName = file
+        excelSaveFL = False
+        Dim menu As New FrmMenuMain
+        menu.Show()
+        Ui.Run(Sub() menu.btnSaveExcel.PerformClick(), Answer(DialogResult.Yes), Answer(DialogResult.OK))
+        menu.Close()
+        Assert.StartsWith(file & " 出力時にエラーが発生しました", Messages(1))
+        Assert.False(excelSaveFL)
+    End Sub
+
+    <Fact>
     Public Sub ClosingMainWindowWithUnsavedFileAsksAndSavesOnYes()
         Dim file = NewBuilding("閉じる邸", 0)
         IO.File.Delete(file)
