@@ -340,7 +340,7 @@ Partial Module M_Common
             Call AddTextBOX(xlSheet, bLeft + jusin(0) * CDec(tINFO.Bairitu) - 15, bTop - jusin(1) * CDec(tINFO.Bairitu) - 16, 30, 30, "●", "X")
 
             '2階 第1荷重
-            If tINFO.FlCnt = 0 Then Exit Function
+            If tINFO.FlCnt = 0 Then Return True
             DaT = Nothing
             '2階Xの軸寸法--------------------------------------------------------------------
             DaT = Wdt_X2
