@@ -349,8 +349,8 @@ Partial Module M_Common
             Cdt_Y2 = Nothing
             jibanINFO = Nothing
         Catch ex As Exception
-            releaseGlobals = False
             C_Trace.LogOut("ER", "GLOBAL変数解放時にエラー発生。詳細：" & ex.Message, True)
+            Return False
         End Try
         Return True
     End Function
