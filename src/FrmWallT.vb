@@ -1126,7 +1126,6 @@ Public Class FrmWallT
         nNo = CInt(Wdt_N1.Rows(tmpRow)(0))
 
         Call DelData(Wdt_N1, tmpRow, gdN1)
-        ' DelData asks for its own confirmation, so each component deletion prompts again.
         Call nDatClear(1)
 
         '一緒に作成した成分壁も削除する
