@@ -210,7 +210,7 @@ Partial Module M_Common
             '耐震壁面積
             Call setTRMensekiDetail(1, xlSheet)
 
-            If counts <> 1 Then GoTo birthday
+            If counts <> 1 Then GoTo Exit_getMenseki_Data
 
             '2階の面積データを取得
             ReDim flSINFO_2(0)
@@ -231,7 +231,7 @@ Partial Module M_Common
             Return False
         End Try
 
-birthday:
+Exit_getMenseki_Data:
         Return True
     End Function
 
