@@ -106,6 +106,25 @@ Public Class FloorAreaTests
     End Sub
 
     <Fact>
+    Public Sub ThreePointsOnALineAddATriangleOfNoArea()
+        Dim menu = OpenMenu(0, "20")
+        Dim s1 As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkTr)
+                                         s1 = f.txtS1.Text
+                                         f.btnSave.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Triangle("0", "0", "1", "1", "3", "3"))
+        menu.Close()
+        Assert.Empty(Messages.Where(Function(m) m.StartsWith("UNEXPECTED")))
+        Assert.Equal("20.000", s1)
+        Assert.Equal("0.000", STRdt01.Rows(0)(9))
+        Assert.Equal(20D, needTINFO.S1)
+    End Sub
+
+    <Fact>
     Public Sub SecondRowIsEditedOnTheFirstVisit()
         Dim menu = OpenMenu(1, "20")
         Dim editA, s1 As String
@@ -131,6 +150,27 @@ Public Class FloorAreaTests
         Assert.Equal(6D, flSINFO_1(1).la)
         ' 4×5 + 6×3.
         Assert.Equal("38.000", s1)
+    End Sub
+
+    <Fact>
+    Public Sub AfterAHeaderSortTheChosenRowIsDeleted()
+        Dim menu = OpenMenu(0, "20")
+        Dim s1 As String
+        Ui.Run(Sub() menu.btnGMenseki.PerformClick(),
+               OnDialog(Of FrmNeedS)(Sub(f)
+                                         ClickLink(f.linkSq)
+                                         ClickLink(f.linkSq)
+                                         ' What a click on the 「a」 header does: the grid's view is sorted, 2×3 first.
+                                         Sdt01.DefaultView.Sort = "a"
+                                         f.gd1.CurrentRowIndex = 0
+                                         Raise(f.gd1, "OnClick")
+                                         f.btnDelete.PerformClick()
+                                         s1 = f.txtS1.Text
+                                         f.btnClose.PerformClick()
+                                     End Sub),
+               Square("0", "0", "4", "5"), Square("4", "0", "2", "3"), Answer(DialogResult.Yes))
+        menu.Close()
+        Assert.Equal("20.000", s1)
     End Sub
 
     <Fact>

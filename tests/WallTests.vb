@@ -151,16 +151,20 @@ Public Class WallTests
     Public Sub DeleteAsksOnceAndKeepsTheWallOnNo()
         SetUpHouse()
         Dim counts As New List(Of Integer)
+        Dim pw As New List(Of String)
         OnWallScreen(Sub(f)
                          f.btnDetail.PerformClick()
                          f.btnDel.PerformClick()
                          counts.Add(Wdt_X1.Rows.Count)
+                         pw.Add(f.txtPwiX1.Text)
                          f.btnDel.PerformClick()
                          counts.Add(Wdt_X1.Rows.Count)
+                         pw.Add(f.txtPwiX1.Text)
                      End Sub,
                      Detail("0", "0", "2", wall1:="G301"),
                      Answer(DialogResult.No), Answer(DialogResult.Yes))
         Assert.Equal({1, 0}, counts)
+        Assert.Equal({"10.40", "0.00"}, pw)
         Assert.Equal(2, Messages.Count)
     End Sub
 
@@ -188,6 +192,28 @@ Public Class WallTests
         Assert.Equal({1, 1, 1, 0, 0, 0}, counts)
         Assert.StartsWith("選択された斜め壁データを削除します", Messages(1))
         Assert.Equal("データが正しく削除されました", Messages(2))
+    End Sub
+
+    <Fact>
+    Public Sub ADiagonalAddedAfterADeleteGetsANewNumber()
+        SetUpHouse()
+        Dim numbers As String = ""
+        OnWallScreen(Sub(f)
+                         f.TabC.SelectedIndex = 4
+                         For Each ye In {"9", "8", "10"}
+                             If ye = "10" Then
+                                 f.gdN1.CurrentRowIndex = 0
+                                 PickRow(f.gdN1)
+                                 f.btnDel_N.PerformClick()
+                             End If
+                             f.txtXs.Text = "0" : f.txtYs.Text = "7" : f.txtXe.Text = "2" : f.txtYe.Text = ye
+                             f.cmbEntry.PerformClick()
+                         Next
+                         numbers = String.Join(" ", Wdt_N1.Rows.Cast(Of DataRow).Select(Function(r) r("Nno")))
+                     End Sub,
+                     Member(brace:=True), Answer(DialogResult.OK), Member(brace:=True), Answer(DialogResult.OK),
+                     Answer(DialogResult.Yes), Answer(DialogResult.OK), Member(brace:=True), Answer(DialogResult.OK))
+        Assert.Equal("302 303", numbers)
     End Sub
 
     <Fact>

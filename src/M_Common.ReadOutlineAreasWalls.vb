@@ -210,7 +210,7 @@ Partial Module M_Common
             '耐震壁面積
             Call setTRMensekiDetail(1, xlSheet)
 
-            If counts <> 1 Then GoTo birthday
+            If counts <> 1 Then GoTo Exit_getMenseki_Data
 
             '2階の面積データを取得
             ReDim flSINFO_2(0)
@@ -231,7 +231,7 @@ Partial Module M_Common
             Return False
         End Try
 
-birthday:
+Exit_getMenseki_Data:
         Return True
     End Function
 
@@ -405,11 +405,9 @@ birthday:
 
                     ' Heron's formula gives the triangle area from its three sides. For sides 3, 4
                     ' and 5, s = 6 and the area is √(6·3·2·1) = 6. Math.Sqrt works in Double, so
-                    ' the product is converted and the root converted back to Decimal. If the
-                    ' sides cannot form a triangle, the root is NaN and CDec throws. That
-                    ' exception is logged below, and the floor's triangles and their total are
-                    ' then not stored.
-                    Dim ms As Decimal = CDec(Math.Sqrt(s * (s - a) * (s - b) * (s - c)))
+                    ' the product is converted and the root converted back to Decimal. Sides
+                    ' that cannot form a triangle give area 0.
+                    Dim ms As Decimal = CDec(Math.Sqrt(Math.Max(0D, s * (s - a) * (s - b) * (s - c))))
                     r_sMS += ms  '面積
 
                     Dim myRow As DataRow
@@ -479,9 +477,9 @@ birthday:
             If tINFO.FlCnt <> 1 Then GoTo reFlag
             '2階の壁情報をデータセットに取込む
             Wds_X2 = New DataSet("X2")
-            Wdt_X2 = Wds_X1.Tables.Add("X2")
+            Wdt_X2 = Wds_X2.Tables.Add("X2")
             Wds_Y2 = New DataSet("Y2")
-            Wdt_Y2 = Wds_Y1.Tables.Add("Y2")
+            Wdt_Y2 = Wds_Y2.Tables.Add("Y2")
             Wds_N2 = New DataSet("N2")
             Wdt_N2 = Wds_N2.Tables.Add("N2")
             Call setKabeDetail(Wdt_X2, 211, xlSheet) 'X方向壁　各2階X方向211行目から始まるデータの1行目から9行目まで、1段ずつ
