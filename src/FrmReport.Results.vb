@@ -475,12 +475,11 @@ Partial Public Class FrmReport
             End If
         End If
 
-        ' P copies the wall value alone, so the ratios below use Pw without the Pe figures filled
-        ' in above.
-        lblKaP1.Text = lblKaPw1.Text
-        lblKbP1.Text = lblKbPw1.Text
-        lblHaP1.Text = lblHaPw1.Text
-        lblHbP1.Text = lblHbPw1.Text
+        ' P is the wall value Pw plus the other elements Pe filled in above.
+        lblKaP1.Text = Format(Val(lblKaPw1.Text) + Val(lblKaPe1.Text), "##0.000")
+        lblKbP1.Text = Format(Val(lblKbPw1.Text) + Val(lblKbPe1.Text), "##0.000")
+        lblHaP1.Text = Format(Val(lblHaPw1.Text) + Val(lblHaPe1.Text), "##0.000")
+        lblHbP1.Text = Format(Val(lblHbPw1.Text) + Val(lblHbPe1.Text), "##0.000")
 
         ' The ratio is P divided by Qr, both read back from label text already rounded to two
         ' decimals. For example, P 12.50 and Qr 10.00 give 1.25. A Qr of zero or less shows 0.00
@@ -557,10 +556,10 @@ Partial Public Class FrmReport
             End If
         End If
 
-        lblKaP2.Text = lblKaPw2.Text
-        lblKbP2.Text = lblKbPw2.Text
-        lblHaP2.Text = lblHaPw2.Text
-        lblHbP2.Text = lblHbPw2.Text
+        lblKaP2.Text = Format(Val(lblKaPw2.Text) + Val(lblKaPe2.Text), "##0.000")
+        lblKbP2.Text = Format(Val(lblKbPw2.Text) + Val(lblKbPe2.Text), "##0.000")
+        lblHaP2.Text = Format(Val(lblHaPw2.Text) + Val(lblHaPe2.Text), "##0.000")
+        lblHbP2.Text = Format(Val(lblHbPw2.Text) + Val(lblHbPe2.Text), "##0.000")
 
         If Val(lblKaQr2.Text) > 0 Then
             lblKaJ2.Text = Format(Val(lblKaP2.Text) / Val(lblKaQr2.Text), "##0.00")

@@ -312,8 +312,9 @@ Partial Public Class FrmReport
         If txtBairitu.Text = "" Then Exit Sub
         '半角変換
         txtBairitu.Text = StrConv(txtBairitu.Text, VbStrConv.Narrow)
-        ' CInt throws on text that is not numeric and rounds a fractional value to an integer.
-        ' There is no Catch in this handler. Empty text leaves Bairitu unchanged.
+        ' CInt rounds a fractional value to an integer. Text that is empty or not numeric leaves
+        ' Bairitu unchanged.
+        If Not IsNumeric(txtBairitu.Text) Then Exit Sub
         tINFO.Bairitu = CInt(txtBairitu.Text)
 
     End Sub
@@ -411,13 +412,13 @@ Partial Public Class FrmReport
                 ' the required strength comes out as 0.
                 Select Case tINFO.Siyou
                     Case 0
-                        Gk_Rf_R = 0.28 * tINFO.TiikiZ
+                        Gk_Rf_R = 0.28
                         QrM01_1_teisu = 0.28
                     Case 1
-                        Gk_Rf_R = 0.4 * tINFO.TiikiZ
+                        Gk_Rf_R = 0.4
                         QrM01_1_teisu = 0.4
                     Case 2
-                        Gk_Rf_R = 0.64 * tINFO.TiikiZ
+                        Gk_Rf_R = 0.64
                         QrM01_1_teisu = 0.64
                 End Select
                 ' For a single storey there is no floor split, so the K1 and Rf1 labels are
@@ -433,23 +434,23 @@ Partial Public Class FrmReport
                         ' 1.3 + 0.07 / 0.5 = 1.44.
                         Rf1 = 0.4 + 0.6 * Rf2
                         ResKnjn = 1.3 + 0.07 / Rf2
-                        Gf = 0.28 * ResKnjn * tINFO.TiikiZ
+                        Gf = 0.28 * ResKnjn
                         QrM02_2_teisu = 0.28
-                        Gk_Rf_R = 0.72 * Rf1 * tINFO.TiikiZ
+                        Gk_Rf_R = 0.72 * Rf1
                         QrM01_1_teisu = 0.72
                     Case 1
                         Rf1 = 0.4 + 0.6 * Rf2
                         ResKnjn = 1.3 + 0.07 / Rf2
-                        Gf = 0.4 * ResKnjn * tINFO.TiikiZ
+                        Gf = 0.4 * ResKnjn
                         QrM02_2_teisu = 0.4
-                        Gk_Rf_R = 0.92 * Rf1 * tINFO.TiikiZ
+                        Gk_Rf_R = 0.92 * Rf1
                         QrM01_1_teisu = 0.92
                     Case 2
                         Rf1 = 0.53 + 0.47 * Rf2
                         ResKnjn = 1.06 + 0.15 / Rf2
-                        Gf = 0.64 * ResKnjn * tINFO.TiikiZ
+                        Gf = 0.64 * ResKnjn
                         QrM02_2_teisu = 0.64
-                        Gk_Rf_R = 1.22 * Rf1 * tINFO.TiikiZ
+                        Gk_Rf_R = 1.22 * Rf1
                         QrM01_1_teisu = 1.22
                 End Select
 

@@ -85,12 +85,18 @@ Public Class ResultTests
                      Shown(s, "lblKeisan lblQr1 lblQr2 | lblGx1 lblGy1 lblSx1 lblSy1 lblex1 lbley1 | lblGx2 lblGy2 lblSx2 lblSy2 lblex2 lbley2 | lblrex1 lblhenx1 lbltex1 lblrey1 lblheny1 lbltey1 | lblrex2 lblhenx2 lbltex2 lblrey2 lblheny2 lbltey2"))
         Assert.Equal("24.19 12.00 1.000 0.80 0.39 | 24.19 12.00 1.000 0.80 0.39 | 9.68 8.00 1.000 0.80 0.66 | 9.68 6.00 0.708 0.80 3.39 0.35 | 0.35",
                      Shown(s, "lblJQrx1 lblJPx1 lblJEx1 lblJDx1 lblJtx1 | lblJQry1 lblJPy1 lblJEy1 lblJDy1 lblJty1 | lblJQrx2 lblJPx2 lblJEx2 lblJDx2 lblJtx2 | lblJQry2 lblJPy2 lblJEy2 lblJDy2 lblJPdy2 lblJty2 | lblAllResult"))
+        ' 地域係数 Z は一度だけ掛かる（Z 0.8：1F 24.19 × 0.8、2F 9.68 × 0.8、平屋 48 × 0.28 × 0.8）
+        tINFO.TiikiZ = 0.8D
+        Assert.Equal("0.50 19.35 0.40 7.74", Shown(Result(), "lblSt1 lblQr1 lblSt2 lblQr2"))
+        tINFO.FlCnt = 0
+        tINFO.FlJudge = False
+        Assert.Equal("0.28 10.75", Shown(Result(), "lblSt1 lblQr1"))
     End Sub
 
     ''' <summary>
     ''' 2F のその他耐力要素（有開口壁を積算, SonotaT 1）は 2F の4分割線（2F 6×4：Y ≥ 3 / Y ≤ 1、
     ''' X ≤ 1.5 / X ≥ 4.5）で振り分ける。1F の線（Y ≥ 4.5 / Y ≤ 1.5、X ≤ 2 / X ≥ 6）なら逆になる壁を置く。
-    ''' 1F の側端部は 2F が掛かる側だけ2階建の率（0.83）、掛からない上端は平屋の率（0.28）。
+    ''' 1F の側端部は 2F が掛かる側だけ2階建の率（0.83）、掛からない上端は平屋の率（0.28）。側端部の P = Pw + Pe。
     ''' </summary>
     <Fact>
     Public Sub SecondFloorOtherElementsAreZonedBySecondFloorQuarterLines()
@@ -102,12 +108,14 @@ Public Class ResultTests
         Rekka()
         Dim s = Result()
         Assert.Equal("1.000 0.000 0.000 2.000", Shown(s, "lblKaPe2 lblKbPe2 lblHaPe2 lblHbPe2"))
+        Assert.Equal("1.000 4.000 4.000 2.000", Shown(s, "lblKaP2 lblKbP2 lblHaP2 lblHbP2"))
         Assert.Equal("3.36 9.96 2.220 2.50", Shown(s, "lblKaQr1 lblKbQr1 lblKaQr2 lblJQex2"))
     End Sub
 
     ''' <summary>
     ''' 結果画面のリンクは入力画面を開き、閉じると計算し直す（劣化を外せば D = 1.00、評点 X = 14 × 0.626 /
-    ''' 13.44 = 0.65）。柱のリンクは在来では断る。図面倍率の欄は 0 なら 25 を入れ、書けば tINFO.Bairitu になる。
+    ''' 13.44 = 0.65）。柱のリンクは在来では断る。図面倍率の欄は 0 なら 25 を入れ、書けば tINFO.Bairitu になる
+    ''' （数値でなければ変えない）。
     ''' </summary>
     <Fact>
     Public Sub LinksReopenInputScreensAndRecomputeAndScaleBoxSetsBairitu()
@@ -123,6 +131,7 @@ Public Class ResultTests
                                           bairitu = tINFO.Bairitu
                                           ClickLink(r.linkRekka)
                                           ClickLink(r.linkC)
+                                          r.txtBairitu.Text = "-"
                                           r.txtBairitu.Text = "３０"
                                           after = Texts(r)
                                           r.Close()
